@@ -1,0 +1,8 @@
+Partial Class configDataSet
+
+
+    Partial Class FLAGDataTable
+
+    End Class
+
+End Class
