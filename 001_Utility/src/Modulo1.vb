@@ -2,12 +2,12 @@ Imports System.Management
 ''' <summary>
 ''' Holds the single DAO engine that varia uses to open the companies database.
 ''' </summary>
-Module UpgradeSupport
+Public Module UpgradeSupport
 
   ' The following Friend variable allows the internal
   ' code to access the default instance at run time.
 
-  Friend DAODBEngine_definst As New DAO.DBEngine
+  Public DAODBEngine_definst As New DAO.DBEngine
 
 End Module
 

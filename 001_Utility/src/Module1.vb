@@ -2,7 +2,7 @@
 ''' Module members are shared: there is one copy for the whole application, visible to every form,
 ''' so a value set on one screen is seen by all of them until it is changed.
 ''' </summary>
-Module Module1
+Public Module Module1
     ''' <summary>
     ''' Starts as an empty string, unlike the other strings here, so string methods can be called on
     ''' it before a company is chosen.
@@ -19,6 +19,8 @@ Module Module1
     Public D_sot As String
     Public D_des As String
     Public D_codazi As String
+    Public D_codcli As Integer
+    Public D_ragsoc As String
     Public AZI_User As String
     ''' <summary>
     ''' Every access flag starts False, so each area stays closed until its flag is set to True. New

@@ -1,4 +1,4 @@
-Module Module2
+Public Module Module2
     Public Percorso As String
     Public G_dir As String 'DIRECTORY AZIENDA SELEZIONATA 
     Public G_ann As String 'ANNO DI ESERCIZIO 
