@@ -4,6 +4,23 @@ Option Explicit On
 Partial Public Class ArtiDS
     Inherits Global.System.Data.DataSet
     
+    Private tableARTICOLI As ARTICOLIDataTable
+    
+    Public Sub New()
+        MyBase.New
+        Me.DataSetName = "ArtiDS"
+        Me.tableARTICOLI = New ARTICOLIDataTable()
+        MyBase.Tables.Add(Me.tableARTICOLI)
+    End Sub
+    
+    Public ReadOnly Property ARTICOLI() As ARTICOLIDataTable
+        Get
+            Return Me.tableARTICOLI
+        End Get
+    End Property
+    
+    Public Delegate Sub ARTICOLIRowChangeEventHandler(ByVal sender As Object, ByVal e As ARTICOLIRowChangeEvent)
+    
     Partial Public Class ARTICOLIDataTable
         Inherits Global.System.Data.TypedTableBase(Of ARTICOLIRow)
         
@@ -184,6 +201,235 @@ Partial Public Class ArtiDS
         Private columnCONTO_CO As Global.System.Data.DataColumn
         
         Private columnCONTO_RI As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "ARTICOLI"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public ReadOnly Property KEY01Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKEY01
+            End Get
+        End Property
+        Public ReadOnly Property CODMAGColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCODMAG
+            End Get
+        End Property
+        Public ReadOnly Property CODARTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCODART
+            End Get
+        End Property
+        Public ReadOnly Property DESARTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDESART
+            End Get
+        End Property
+        Public ReadOnly Property DES02Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDES02
+            End Get
+        End Property
+        Public ReadOnly Property DES03Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDES03
+            End Get
+        End Property
+        Public ReadOnly Property GRUMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGRUME
+            End Get
+        End Property
+        Public ReadOnly Property GRUME1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGRUME1
+            End Get
+        End Property
+        Public ReadOnly Property GRUME2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGRUME2
+            End Get
+        End Property
+        Public ReadOnly Property UMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUM
+            End Get
+        End Property
+        Public ReadOnly Property CODIVAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCODIVA
+            End Get
+        End Property
+        Public ReadOnly Property PREZZOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPREZZO
+            End Get
+        End Property
+        Public ReadOnly Property RICARICO1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRICARICO1
+            End Get
+        End Property
+        Public ReadOnly Property RICARICO2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRICARICO2
+            End Get
+        End Property
+        Public ReadOnly Property RICARICO3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRICARICO3
+            End Get
+        End Property
+        Public ReadOnly Property RICARICO4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRICARICO4
+            End Get
+        End Property
+        Public ReadOnly Property RICARICO5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRICARICO5
+            End Get
+        End Property
+        Public ReadOnly Property RICARICO6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRICARICO6
+            End Get
+        End Property
+        Public ReadOnly Property SC01Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC01
+            End Get
+        End Property
+        Public ReadOnly Property SC02Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC02
+            End Get
+        End Property
+        Public ReadOnly Property SC03Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC03
+            End Get
+        End Property
+        Public ReadOnly Property SC04Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC04
+            End Get
+        End Property
+        Public ReadOnly Property SC05Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC05
+            End Get
+        End Property
+        Public ReadOnly Property SC06Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC06
+            End Get
+        End Property
+        Public ReadOnly Property SC11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC11
+            End Get
+        End Property
+        Public ReadOnly Property SC12Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC12
+            End Get
+        End Property
+        Public ReadOnly Property SC13Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC13
+            End Get
+        End Property
+        Public ReadOnly Property SC14Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC14
+            End Get
+        End Property
+        Public ReadOnly Property SC15Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC15
+            End Get
+        End Property
+        Public ReadOnly Property SC16Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC16
+            End Get
+        End Property
+        Public ReadOnly Property SC21Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC21
+            End Get
+        End Property
+        Public ReadOnly Property SC22Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC22
+            End Get
+        End Property
+        Public ReadOnly Property SC23Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC23
+            End Get
+        End Property
+        Public ReadOnly Property SC24Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC24
+            End Get
+        End Property
+        Public ReadOnly Property SC25Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC25
+            End Get
+        End Property
+        Public ReadOnly Property SC26Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSC26
+            End Get
+        End Property
+        Public ReadOnly Property IMPORTO1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIMPORTO1
+            End Get
+        End Property
+        Public ReadOnly Property IMPORTO2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIMPORTO2
+            End Get
+        End Property
+        Public ReadOnly Property IMPORTO3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIMPORTO3
+            End Get
+        End Property
+        Public ReadOnly Property IMPORTO4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIMPORTO4
+            End Get
+        End Property
+        Public ReadOnly Property IMPORTO5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIMPORTO5
+            End Get
+        End Property
+        Public ReadOnly Property IMPORTO6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIMPORTO6
+            End Get
+        End Property
+        Public ReadOnly Property QTAORDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQTAORD
+            End Get
+        End Property
+        Public ReadOnly Property VALORDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVALORD
+            End Get
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -704,6 +950,20 @@ Partial Public Class ArtiDS
             Me.columnCONTO_RI = MyBase.Columns("CONTO_RI")
         End Sub
         
+    End Class
+    
+    Public Class ARTICOLIRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Public Sub New(ByVal row As ARTICOLIRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.Row = row
+            Me.Action = action
+        End Sub
+        
+        Public ReadOnly Property Row As ARTICOLIRow
+        
+        Public ReadOnly Property Action As Global.System.Data.DataRowAction
     End Class
     
 End Class

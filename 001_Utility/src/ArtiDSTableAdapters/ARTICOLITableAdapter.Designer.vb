@@ -10,6 +10,82 @@ Namespace ArtiDSTableAdapters
         
         Private _commandCollection() As Global.System.Data.OleDb.OleDbCommand
         
+        Private _adapter As Global.System.Data.OleDb.OleDbDataAdapter
+        
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.OleDb.OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Connection() As Global.System.Data.OleDb.OleDbConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+        End Property
+        
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.OleDb.OleDbCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        Public Property ClearBeforeFill() As Boolean
+        
+        Private Sub InitAdapter()
+            ' INSERT and UPDATE take every column of ARTICOLI in table order, as Insert and Update
+            ' set them. UPDATE then checks Original_KEY01 and, for every other column, an IsNull
+            ' flag and the original value, so its parameters are 89 + 1 + 88 * 2 = 266.
+            Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
+            Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand() With {.Connection = Me.Connection}
+            Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand() With {.Connection = Me.Connection}
+            Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand() With {.Connection = Me.Connection, .CommandText = "DELETE FROM ARTICOLI WHERE (KEY01 = ?)"}
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_KEY01", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "KEY01", Global.System.Data.DataRowVersion.Original, false, Nothing))
+            Dim columns As Global.System.Data.DataColumnCollection = New ArtiDS.ARTICOLIDataTable().Columns
+            Dim names As String = "", marks As String = "", sets As String = "", where As String = "(KEY01 = ?)"
+            For Each column As Global.System.Data.DataColumn In columns
+                names = names & ", " & column.ColumnName
+                marks = marks & ", ?"
+                sets = sets & ", " & column.ColumnName & " = ?"
+                Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter(column.ColumnName, OleDbTypeOf(column), 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), column.ColumnName, Global.System.Data.DataRowVersion.Current, false, Nothing))
+                Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter(column.ColumnName, OleDbTypeOf(column), 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), column.ColumnName, Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Next
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_KEY01", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "KEY01", Global.System.Data.DataRowVersion.Original, false, Nothing))
+            For Each column As Global.System.Data.DataColumn In columns
+                If (column.ColumnName <> "KEY01") Then
+                    where = where & " AND ((? = 1 AND " & column.ColumnName & " IS NULL) OR (" & column.ColumnName & " = ?))"
+                    Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IsNull_" & column.ColumnName, Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), column.ColumnName, Global.System.Data.DataRowVersion.Original, true, Nothing))
+                    Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_" & column.ColumnName, OleDbTypeOf(column), 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), column.ColumnName, Global.System.Data.DataRowVersion.Original, false, Nothing))
+                End If
+            Next
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO ARTICOLI (" & names.Substring(2) & ") VALUES (" & marks.Substring(2) & ")"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE ARTICOLI SET " & sets.Substring(2) & " WHERE (" & where & ")"
+        End Sub
+        
+        Private Shared Function OleDbTypeOf(ByVal column As Global.System.Data.DataColumn) As Global.System.Data.OleDb.OleDbType
+            If (column.DataType Is GetType(Short)) Then
+                Return Global.System.Data.OleDb.OleDbType.SmallInt
+            End If
+            If (column.DataType Is GetType(Double)) Then
+                Return Global.System.Data.OleDb.OleDbType.[Double]
+            End If
+            Return Global.System.Data.OleDb.OleDbType.WChar
+        End Function
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitConnection()
