@@ -6,6 +6,59 @@ Namespace FadatiDSTableAdapters
     Partial Public Class FADATITableAdapter
         Inherits Global.System.ComponentModel.Component
         
+        Private _adapter As Global.System.Data.OleDb.OleDbDataAdapter
+        
+        Private _connection As Global.System.Data.OleDb.OleDbConnection
+        
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.OleDb.OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Connection() As Global.System.Data.OleDb.OleDbConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+        End Property
+        
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.OleDb.OleDbConnection()
+            Me._connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Global.Utility.Module2.G_dir & "\GEADB.mdb"
+        End Sub
+        
+        Private Sub InitAdapter()
+            ' The INSERT takes every column of FADATI in table order, as Insert sets them.
+            Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
+            Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand() With {.Connection = Me.Connection}
+            Dim names As String = "", marks As String = ""
+            For Each column As Global.System.Data.DataColumn In New FadatiDS.FADATIDataTable().Columns
+                names = names & ", " & column.ColumnName
+                marks = marks & ", ?"
+                Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter(column.ColumnName, OleDbTypeOf(column), 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), column.ColumnName, Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Next
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO FADATI (" & names.Substring(2) & ") VALUES (" & marks.Substring(2) & ")"
+        End Sub
+        
+        Private Shared Function OleDbTypeOf(ByVal column As Global.System.Data.DataColumn) As Global.System.Data.OleDb.OleDbType
+            If (column.DataType Is GetType(Short)) Then
+                Return Global.System.Data.OleDb.OleDbType.SmallInt
+            End If
+            If (column.DataType Is GetType(Double)) Then
+                Return Global.System.Data.OleDb.OleDbType.[Double]
+            End If
+            If (column.DataType Is GetType(Date)) Then
+                Return Global.System.Data.OleDb.OleDbType.[Date]
+            End If
+            Return Global.System.Data.OleDb.OleDbType.WChar
+        End Function
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
