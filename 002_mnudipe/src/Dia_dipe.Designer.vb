@@ -27,7 +27,7 @@ Partial Class Dia_dipe
         Me.OK_Button = New System.Windows.Forms.Button
         Me.Cancel_Button = New System.Windows.Forms.Button
         Me.DataGridView1 = New System.Windows.Forms.DataGridView
-        Me.DipeDS = New mnu_dipe.DipeDS
+        Me.DipeDS = New mnu_dipe.ds_dipe
         Me.DIPENDENTIBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DIPENDENTITableAdapter = New mnu_dipe.DipeDSTableAdapters.DIPENDENTITableAdapter
         Me.DICODDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -196,7 +196,7 @@ Partial Class Dia_dipe
     Friend WithEvents OK_Button As System.Windows.Forms.Button
     Friend WithEvents Cancel_Button As System.Windows.Forms.Button
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
-    Friend WithEvents DipeDS As mnu_dipe.DipeDS
+    Friend WithEvents DipeDS As mnu_dipe.ds_dipe
     Friend WithEvents DIPENDENTIBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DIPENDENTITableAdapter As mnu_dipe.DipeDSTableAdapters.DIPENDENTITableAdapter
     Friend WithEvents DICODDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn

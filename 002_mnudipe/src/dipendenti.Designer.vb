@@ -53,7 +53,7 @@ Partial Class dipendenti
     Friend WithEvents DataGridTextBoxColumn1 As System.Windows.Forms.DataGridTextBoxColumn
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents grd_tar As System.Windows.Forms.DataGridView
-    Friend WithEvents TariffeDS As mnu_dipe.dipendentiDataSet
+    Friend WithEvents TariffeDS As mnu_dipe.ds_dipe
     Friend WithEvents TARIFFETableAdapter As mnu_dipe.dipendentiDataSetTableAdapters.TARIFFETableAdapter
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -76,7 +76,7 @@ Partial Class dipendenti
     Friend WithEvents btn_lisdipe As System.Windows.Forms.ToolStripButton
     Friend WithEvents Folder As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents DIPENDENTIBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DipeDS As mnu_dipe.DipeDS
+    Friend WithEvents DipeDS As mnu_dipe.ds_dipe
     Friend WithEvents DIPENDENTITableAdapter As mnu_dipe.DipeDSTableAdapters.DIPENDENTITableAdapter
     Friend WithEvents btn_load As System.Windows.Forms.Button
     Friend WithEvents TAIDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -119,7 +119,7 @@ Partial Class dipendenti
         Me.TADATAFI = New mnu_dipe.CalendarColumn
         Me.TACOSTO = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.TARIFFEBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.TariffeDS = New mnu_dipe.dipendentiDataSet
+        Me.TariffeDS = New mnu_dipe.ds_dipe
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.lbl_codepass = New System.Windows.Forms.Label
         Me.lbl_code = New System.Windows.Forms.Label
@@ -162,7 +162,7 @@ Partial Class dipendenti
         Me.btn_load = New System.Windows.Forms.Button
         Me.Folder = New System.Windows.Forms.FolderBrowserDialog
         Me.DIPENDENTIBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DipeDS = New mnu_dipe.DipeDS
+        Me.DipeDS = New mnu_dipe.ds_dipe
         Me.DIPENDENTITableAdapter = New mnu_dipe.DipeDSTableAdapters.DIPENDENTITableAdapter
         CType(Me.StatusBarPanel2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.stb01, System.ComponentModel.ISupportInitialize).BeginInit()

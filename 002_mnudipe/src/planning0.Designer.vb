@@ -37,7 +37,7 @@ Partial Class planning0
         Me.dt_end = New System.Windows.Forms.DateTimePicker()
         Me.coddipe = New System.Windows.Forms.TextBox()
         Me.DipeBindingsource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DipeDS1 = New mnu_dipe.DipeDS()
+        Me.DipeDS1 = New mnu_dipe.ds_dipe()
         Me.grume1 = New System.Windows.Forms.TextBox()
         Me.nomedip = New System.Windows.Forms.TextBox()
         Me.t1 = New System.Windows.Forms.TextBox()
@@ -361,7 +361,7 @@ End Sub
     Friend WithEvents editPL_ID2 As System.Windows.Forms.TextBox
     Friend WithEvents dt_start As System.Windows.Forms.DateTimePicker
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents DipeDS1 As mnu_dipe.DipeDS
+    Friend WithEvents DipeDS1 As mnu_dipe.ds_dipe
     Friend WithEvents DipeBindingsource As System.Windows.Forms.BindingSource
     Friend WithEvents DIPENDENTITableAdapter As mnu_dipe.DipeDSTableAdapters.DIPENDENTITableAdapter
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
