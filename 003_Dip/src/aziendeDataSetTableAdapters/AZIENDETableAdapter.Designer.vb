@@ -1,0 +1,57 @@
+Option Strict Off
+Option Explicit On
+
+Namespace aziendeDataSetTableAdapters
+    
+    Partial Public Class AZIENDETableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.System.Data.OleDb.OleDbDataAdapter
+        
+        Private _connection As Global.System.Data.OleDb.OleDbConnection
+        
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.OleDb.OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Connection() As Global.System.Data.OleDb.OleDbConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+        End Property
+        
+        Public Property ClearBeforeFill() As Boolean
+        
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.OleDb.OleDbConnection()
+            Me._connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Global.Utility.Module2.Percorso & "\AZIENDE.MDB"
+        End Sub
+        
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
+        End Sub
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As aziendeDataSet.AZIENDEDataTable) As Integer
+            Me.Adapter.SelectCommand = New Global.System.Data.OleDb.OleDbCommand() With {.Connection = Me.Connection, .CommandText = "SELECT AZCOD, AZRAG, AZIND, AZCAP, AZCIT, AZTEL, AZPRO, AZIVA, AZANN, REPIMM, REPACC, REPFDT, REPPRE, REPDDT, DIRFILE FROM AZIENDE"}
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+    End Class
+    
+End Namespace
