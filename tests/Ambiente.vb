@@ -1,0 +1,90 @@
+Imports System.IO
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The test's working folder, made by the installer stand-in (stubs/installa.sh), with rows the
+''' test writes itself; modal windows are closed by a timer and their texts collected.
+''' </summary>
+Public Module Ambiente
+    Public ReadOnly Radice As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(Ambiente).Assembly.Location), "..", "..", ".."))
+    Public Const AZIENDE As String = "c:\brinebex.net\arc\AZIENDE.MDB"
+    Public Const STAMPE As String = "c:\brinebex.net\arc\STFATTURE.MDB"
+
+    ''' <summary>A new working folder with the empty databases; it becomes the current folder.</summary>
+    Public Sub Nuovo()
+        Dim cartella = Path.Combine(Path.GetTempPath(), "dipe-" & Guid.NewGuid().ToString("N"))
+        Dim p = Process.Start(New ProcessStartInfo("bash", """" & Path.Combine(Radice, "stubs", "installa.sh") & """ """ & cartella & """") With {.UseShellExecute = False})
+        p.WaitForExit()
+        Assert.Equal(0, p.ExitCode)
+        Directory.SetCurrentDirectory(cartella)
+    End Sub
+
+    ''' <summary>A company: its AZIENDE row and its folder with a copy of the template database.</summary>
+    Public Function Azienda(ByVal cod As String, ByVal rag As String) As String
+        Sql(AZIENDE, "INSERT INTO AZIENDE (AZCOD, AZRAG) VALUES (?, ?)", cod, rag)
+        Directory.CreateDirectory("c:\brinebex.net\arc\" & cod)
+        File.Copy("c:\brinebex.net\arc\arc\geadb.mdb", "c:\brinebex.net\arc\" & cod & "\GEADB.MDB")
+        G_azi = cod
+        assegnadir()
+        Return "c:\brinebex.net\arc\" & cod & "\GEADB.MDB"
+    End Function
+
+    Public Function Sql(ByVal file As String, ByVal testo As String, ParamArray valori() As Object) As Integer
+        Using cn As New SqliteConnection("Data Source=" & file), cmd = cn.CreateCommand()
+            cn.Open()
+            cmd.CommandText = testo
+            For Each v In valori
+                cmd.Parameters.Add(New SqliteParameter With {.Value = v})
+            Next
+            Return cmd.ExecuteNonQuery()
+        End Using
+    End Function
+
+    Public Function Valore(ByVal file As String, ByVal testo As String, ParamArray valori() As Object) As Object
+        Using cn As New SqliteConnection("Data Source=" & file), cmd = cn.CreateCommand()
+            cn.Open()
+            cmd.CommandText = testo
+            For Each v In valori
+                cmd.Parameters.Add(New SqliteParameter With {.Value = v})
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Runs azione; every modal window it opens is closed and its text collected.</summary>
+    Public Function Dialoghi(ByVal azione As Action, Optional ByVal risposta As Action(Of Form) = Nothing) As List(Of String)
+        Dim testi As New List(Of String)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.Modal Then
+                                       Dim campo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                       testi.Add(If(campo IsNot Nothing, CStr(campo.GetValue(f)), f.Text))
+                                       If risposta IsNot Nothing AndAlso campo Is Nothing Then risposta(f) Else f.Close()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            azione()
+            Application.DoEvents()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+        Return testi
+    End Function
+
+    ''' <summary>Calls a private or protected method, as the form's own event would.</summary>
+    Public Function Chiama(ByVal oggetto As Object, ByVal nome As String, ParamArray argomenti() As Object) As Object
+        Dim m = oggetto.GetType().GetMethod(nome, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+        Try
+            Return m.Invoke(oggetto, argomenti)
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Function
+End Module
