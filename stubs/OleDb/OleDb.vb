@@ -8,6 +8,7 @@ Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
 
+    ' The types of Jet's columns (Text, Memo, Byte, Short, Long, Single, Double, Currency, Date/Time, Yes/No).
     Public Enum OleDbType
         Empty = 0
         SmallInt = 2
@@ -17,21 +18,9 @@ Namespace Global.System.Data.OleDb
         Currency = 6
         [Date] = 7
         [Boolean] = 11
-        [Decimal] = 14
         UnsignedTinyInt = 17
-        BigInt = 20
-        Binary = 128
-        [Char] = 129
         WChar = 130
-        Numeric = 131
-        DBDate = 133
-        DBTimeStamp = 135
-        VarChar = 200
-        LongVarChar = 201
-        VarWChar = 202
         LongVarWChar = 203
-        VarBinary = 204
-        LongVarBinary = 205
     End Enum
 
     Public Class OleDbConnection
@@ -258,12 +247,11 @@ Namespace Global.System.Data.OleDb
                 Case OleDbType.Integer : Return GetType(Integer)
                 Case OleDbType.Single : Return GetType(Single)
                 Case OleDbType.Double : Return GetType(Double)
-                Case OleDbType.Currency, OleDbType.Decimal, OleDbType.Numeric : Return GetType(Decimal)
-                Case OleDbType.Date, OleDbType.DBDate, OleDbType.DBTimeStamp : Return GetType(Date)
+                Case OleDbType.Currency : Return GetType(Decimal)
+                Case OleDbType.Date : Return GetType(Date)
                 Case OleDbType.Boolean : Return GetType(Boolean)
                 Case OleDbType.UnsignedTinyInt : Return GetType(Byte)
-                Case OleDbType.BigInt : Return GetType(Long)
-                Case OleDbType.Char, OleDbType.WChar, OleDbType.VarChar, OleDbType.VarWChar, OleDbType.LongVarChar, OleDbType.LongVarWChar : Return GetType(String)
+                Case OleDbType.WChar, OleDbType.LongVarWChar : Return GetType(String)
             End Select
             Return Nothing
         End Function
