@@ -9,17 +9,24 @@ Imports Mono.Data.Sqlite
 ''' test writes itself; modal windows are closed by a timer and their texts collected.
 ''' </summary>
 Public Module Ambiente
-    Public ReadOnly Radice As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(Ambiente).Assembly.Location), "..", "..", ".."))
+    Public ReadOnly Radice As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(New Uri(GetType(Ambiente).Assembly.CodeBase).LocalPath), "..", "..", ".."))
     Public Const AZIENDE As String = "c:\brinebex.net\arc\AZIENDE.MDB"
     Public Const STAMPE As String = "c:\brinebex.net\arc\STFATTURE.MDB"
+    ''' <summary>Exceptions of the forms' event handlers, which Mono would show in a modal window.</summary>
+    Public ReadOnly Errori As New List(Of Exception)
+
+    Sub New()
+        AddHandler Application.ThreadException, Sub(s, e) Errori.Add(e.Exception)
+    End Sub
 
     ''' <summary>A new working folder with the empty databases; it becomes the current folder.</summary>
     Public Sub Nuovo()
         Dim cartella = Path.Combine(Path.GetTempPath(), "dipe-" & Guid.NewGuid().ToString("N"))
-        Dim p = Process.Start(New ProcessStartInfo("bash", """" & Path.Combine(Radice, "stubs", "installa.sh") & """ """ & cartella & """") With {.UseShellExecute = False})
+        Dim p = Process.Start(New ProcessStartInfo("bash", """" & Path.Combine(Radice, "stubs", "installa.sh") & """ """ & cartella & """") With {.UseShellExecute = False, .RedirectStandardError = True})
         p.WaitForExit()
-        Assert.Equal(0, p.ExitCode)
+        Assert.True(p.ExitCode = 0, p.StandardError.ReadToEnd())
         Directory.SetCurrentDirectory(cartella)
+        Errori.Clear()
     End Sub
 
     ''' <summary>A company: its AZIENDE row and its folder with a copy of the template database.</summary>
@@ -84,7 +91,8 @@ Public Module Ambiente
         Try
             Return m.Invoke(oggetto, argomenti)
         Catch ex As TargetInvocationException
-            Throw ex.InnerException
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+            Return Nothing
         End Try
     End Function
 End Module

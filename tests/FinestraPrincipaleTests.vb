@@ -26,10 +26,13 @@ Public Class FinestraPrincipaleTests
 
     <Fact>
     Public Sub InfoMostraLaVersioneDelProgramma()
+        Nuovo()
+        Azienda("0001", "Alfa srl")
         Dim dipe As New DIPE()
         dipe.Show()
         Chiama(dipe, "InfoToolStripMenuItem_Click", dipe, EventArgs.Empty)
         Dim finestra = Assert.IsType(Of info)(Assert.Single(dipe.MdiChildren))
         Assert.Matches("^Versione \d+\.\d+\.\d+$", finestra.lbl_versione.Text)
+        Assert.Empty(Errori)
     End Sub
 End Class

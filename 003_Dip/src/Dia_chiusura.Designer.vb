@@ -12,24 +12,28 @@ Partial Class Dia_chiusura
         '
         'Label1
         '
+        Me.Label1.Name = "Label1"
         Me.Label1.Location = New System.Drawing.Point(12, 12)
         Me.Label1.Size = New System.Drawing.Size(300, 30)
         Me.Label1.Text = "Uscire dal programma?"
         '
         'btn_esci
         '
+        Me.btn_esci.Name = "btn_esci"
         Me.btn_esci.Location = New System.Drawing.Point(12, 50)
         Me.btn_esci.Size = New System.Drawing.Size(95, 28)
         Me.btn_esci.Text = "Esci"
         '
         'btn_backup
         '
+        Me.btn_backup.Name = "btn_backup"
         Me.btn_backup.Location = New System.Drawing.Point(115, 50)
         Me.btn_backup.Size = New System.Drawing.Size(95, 28)
         Me.btn_backup.Text = "Backup"
         '
         'btn_annulla
         '
+        Me.btn_annulla.Name = "btn_annulla"
         Me.btn_annulla.Location = New System.Drawing.Point(218, 50)
         Me.btn_annulla.Size = New System.Drawing.Size(95, 28)
         Me.btn_annulla.Text = "Annulla"
