@@ -61,8 +61,9 @@ Public Module Ambiente
         End Using
     End Function
 
-    ''' <summary>Runs azione; every modal window it opens is closed and its text collected.</summary>
-    Public Function Dialoghi(ByVal azione As Action, Optional ByVal risposta As Action(Of Form) = Nothing) As List(Of String)
+    ''' <summary>Runs azione; every modal window it opens is closed and its text collected (a Yes/No
+    ''' message box is answered Yes when si is set).</summary>
+    Public Function Dialoghi(ByVal azione As Action, Optional ByVal risposta As Action(Of Form) = Nothing, Optional ByVal si As Boolean = False) As List(Of String)
         Dim testi As New List(Of String)
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
@@ -70,7 +71,14 @@ Public Module Ambiente
                                    If f.Modal Then
                                        Dim campo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                        testi.Add(If(campo IsNot Nothing, CStr(campo.GetValue(f)), f.Text))
-                                       If risposta IsNot Nothing AndAlso campo Is Nothing Then risposta(f) Else f.Close()
+                                       Dim sì = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) si AndAlso campo IsNot Nothing AndAlso b.Text = "Yes")
+                                       If sì IsNot Nothing Then
+                                           sì.PerformClick()
+                                       ElseIf risposta IsNot Nothing AndAlso campo Is Nothing Then
+                                           risposta(f)
+                                       Else
+                                           f.Close()
+                                       End If
                                    End If
                                Next
                            End Sub

@@ -1,0 +1,64 @@
+Imports System.IO
+Imports Dip
+
+Public Class BackupTests
+
+    ''' <summary>The user's answer to the folder dialog (OK on the folder shown) or the file dialog (the name typed, Open).</summary>
+    Private Shared Function Scegli(ByVal file As String) As Action(Of Form)
+        Return Sub(f)
+                   If file IsNot Nothing Then f.Controls.OfType(Of ComboBox)().ElementAt(1).Text = file
+                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK" OrElse b.Text = "Open").PerformClick()
+               End Sub
+    End Function
+
+    <Fact>
+    Public Sub BackupRipristinoECompattazioneScrivonoIlLog()
+        Nuovo()
+        Dim db = Azienda("0001", "Alfa srl")
+        Sql(db, "INSERT INTO UTENTI (UT_NOME) VALUES ('prima')")
+        Dim dipe As New DIPE()
+        dipe.Show()
+        Dim bk As New backup With {.AZI_Codice = "0001", .AZI_User = "mario", .MdiParent = dipe}
+        bk.Show()
+        Assert.Equal("0001", bk.lbl_codazi.Text)
+        ' A short folder: the restore writes its path into LOG_DES, Text(50).
+        Dim cartella = Path.Combine(Path.GetTempPath(), "bk" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Directory.CreateDirectory(cartella)
+        Try
+            ' Backup: the file is named folder\0001_yyyymmdd_hhmm.mdb; here that is one file name beside the folder.
+            bk.win_dir.SelectedPath = cartella
+            Assert.Contains("Backup terminato", Dialoghi(Sub() bk.btn_backup.PerformClick(), Scegli(Nothing)))
+            Dim copia = Assert.Single(Directory.GetFiles(Path.GetTempPath(), Path.GetFileName(cartella) & "\0001_*.mdb"))
+            Dim nome = copia.Substring(cartella.Length + 1)
+            Assert.Matches("^0001_\d{8}_\d{4}\.mdb$", nome)
+            Assert.Equal(1L, Valore(copia, "SELECT COUNT(*) FROM UTENTI"))
+            Assert.Equal("mario", Valore(db, "SELECT LOG_UTENTE FROM LOG WHERE LOG_DES = ?", "Backup: " & nome.Replace(".mdb", "")))
+            Sql(db, "INSERT INTO UTENTI (UT_NOME) VALUES ('dopo')")
+
+            ' Restore of that file as written here: its SafeFileName keeps the folder's name, so it is refused.
+            Dim testi = Dialoghi(Sub() bk.btn_ripristina.PerformClick(), Scegli(copia), si:=True)
+            Assert.Contains("File selezionato errato" & Chr(13) & "deve iniziare con: 0001", testi)
+            Assert.Equal(2L, Valore(db, "SELECT COUNT(*) FROM UTENTI"))
+
+            ' The same file in the folder, as Windows writes it: restored after Yes.
+            File.Move(copia, Path.Combine(cartella, nome))
+            testi = Dialoghi(Sub() bk.btn_ripristina.PerformClick(), Scegli(Path.Combine(cartella, nome)), si:=True)
+            Assert.Contains("File da rispristinare:" & nome, testi)
+            Assert.Contains("Ripristino terminato", testi)
+            Assert.Equal("prima", Valore(db, "SELECT GROUP_CONCAT(UT_NOME) FROM UTENTI"))
+            Assert.Equal(1L, Valore(db, "SELECT COUNT(*) FROM LOG WHERE LOG_DES = ?", "Ripristinato db: " & cartella))
+
+            ' Compact: the file is rewritten in place and the temporary copy removed.
+            Assert.Contains("Database compattato", Dialoghi(Sub() bk.btn_compatta.PerformClick()))
+            Assert.False(File.Exists("c:\brinebex.net\arc\backup\compatta.mdb"))
+            Assert.Equal("prima", Valore(db, "SELECT GROUP_CONCAT(UT_NOME) FROM UTENTI"))
+            Assert.Equal(2L, Valore(db, "SELECT COUNT(*) FROM LOG WHERE LOG_UTENTE = 'mario' AND LOG_DES IN ('Compattato database', ?)", "Ripristinato db: " & cartella))
+            Assert.Empty(Errori)
+        Finally
+            For Each f In Directory.GetFiles(Path.GetTempPath(), Path.GetFileName(cartella) & "*")
+                File.Delete(f)
+            Next
+            Directory.Delete(cartella, True)
+        End Try
+    End Sub
+End Class
