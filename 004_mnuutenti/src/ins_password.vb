@@ -17,6 +17,7 @@ Public Class ins_password
     Private Sub btn_salva_Click(sender As System.Object, e As System.EventArgs) Handles btn_salva.Click
         If pass1.Text = pass2.Text Then
             editPASSWORD.Text = pass1.Text
+            editPASSWORD.DataBindings("Text").WriteValue()
             UTENTIBindingSource.EndEdit()
             UTENTITableAdapter.Update(UtentiDS.UTENTI)
             UtentiDS.AcceptChanges()

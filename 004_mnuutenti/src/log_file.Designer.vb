@@ -247,6 +247,7 @@ Partial Class log_file
         '
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.PowderBlue
         Me.grd_log.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.grd_log.AllowUserToAddRows = False
         Me.grd_log.AutoGenerateColumns = False
         Me.grd_log.BackgroundColor = System.Drawing.Color.Gainsboro
         Me.grd_log.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -153,7 +153,11 @@ Public Class log_file
     End Sub
 
     Private Sub btn_elimina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_elimina.Click
-
+        ' The rows shown by the current selection are deleted from LOG.
+        Do While LOGBindingSource.Count > 0
+            LOGBindingSource.RemoveAt(0)
+        Loop
+        LOGTableAdapter.Update(LogDS.LOG)
     End Sub
 
     Private Sub editDESC_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editDESC.Enter

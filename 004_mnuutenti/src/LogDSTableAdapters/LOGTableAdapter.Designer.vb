@@ -42,6 +42,8 @@ Namespace LogDSTableAdapters
         
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
+            Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand() With {.Connection = Me.Connection, .CommandText = "DELETE FROM [LOG] WHERE (ID = ?)"}
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ID", Global.System.Data.DataRowVersion.Original, false, Nothing))
         End Sub
         
         Public Overridable Overloads Function Fill(ByVal dataTable As LogDS.LOGDataTable) As Integer
@@ -50,6 +52,10 @@ Namespace LogDSTableAdapters
                 dataTable.Clear
             End If
             Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        Public Overridable Overloads Function Update(ByVal dataTable As LogDS.LOGDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
         End Function
         
     End Class
