@@ -5,7 +5,7 @@ Imports mnu_tabl
 Public Class TabelleTests
 
     <Fact>
-    Public Sub LaTabellaOrariSalvaERilegge()
+    Public Sub TabellaOrariEProgressiviSalvanoERileggono()
         Nuovo()
         Dim db = Azienda("0001", "Alfa srl")
         Dim dipe As New DIPE()
@@ -28,16 +28,8 @@ Public Class TabelleTests
         Assert.Equal("08:00", ore2.ordini.Text)
         Assert.Equal("06:00", ore2.stranotend.Text)
         ore2.Close()
-        Assert.Empty(Errori)
-    End Sub
 
-    <Fact>
-    Public Sub IProgressiviSalvanoERileggonoIlContatore()
-        Nuovo()
-        Dim db = Azienda("0001", "Alfa srl")
-        Dim dipe As New DIPE()
-        dipe.Show()
-        ' With no DIP row the window makes one with NUMDIP 1.
+        ' Progressivi: with no DIP row the window makes one with NUMDIP 1.
         Dim pre As New numpre With {.AZI_codice = "0001", .AZI_user = "mario", .MdiParent = dipe}
         pre.Show()
         Application.DoEvents()

@@ -8,10 +8,13 @@ Public Class UtentiTests
     End Function
 
     <Fact>
-    Public Sub UtentiAmministratoreEPasswordSalvanoGliUtenti()
+    Public Sub UtentiPasswordELogDelleOperazioni()
         Nuovo()
         Dim db = Azienda("0001", "Alfa srl")
         Sql(db, "INSERT INTO UTENTI (UT_NOME, UT_PASSWORD, UT_ATTIVO, UT_AMMINISTRATORE) VALUES ('admin', 'a1', 0, 1), ('luca', 'l1', 0, 0), ('mario', 'm1', 0, 0)")
+        Dim oggi = Date.Today
+        Sql(db, "INSERT INTO LOG (LOG_UTENTE, LOG_DATA, LOG_ORA, LOG_DES) VALUES ('mario', ?, ?, 'Backup: uno'), ('mario', ?, ?, 'Accesso'), ('mario', ?, ?, 'Vecchio')",
+            oggi, oggi.AddHours(9), oggi.AddDays(-1), oggi.AddHours(10), oggi.AddDays(-30), oggi.AddHours(12))
         Dim dipe As New DIPE()
         dipe.Show()
 
@@ -46,23 +49,12 @@ Public Class UtentiTests
         Assert.Equal({"Password aggiornata"}, Dialoghi(Sub() ip.btn_salva.PerformClick()))
         Assert.Equal("admin:a1 luca:l2 mario:m2", Utenti(db))
         Assert.Equal("luca", Valore(db, "SELECT LOG_UTENTE FROM LOG WHERE LOG_DES = 'Aggiornamento password'"))
-        Assert.Empty(Errori)
-    End Sub
 
-    <Fact>
-    Public Sub IlLogSiCercaSiEliminaESiStampa()
-        Nuovo()
-        Dim db = Azienda("0001", "Alfa srl")
-        Sql(db, "INSERT INTO UTENTI (UT_NOME, UT_PASSWORD) VALUES ('mario', 'm1'), ('luca', 'l1')")
-        Dim oggi = Date.Today
-        Sql(db, "INSERT INTO LOG (LOG_UTENTE, LOG_DATA, LOG_ORA, LOG_DES) VALUES ('mario', ?, ?, 'Backup: uno'), ('mario', ?, ?, 'Accesso'), ('luca', ?, ?, 'Accesso'), ('mario', ?, ?, 'Vecchio')",
-            oggi, oggi.AddHours(9), oggi.AddDays(-1), oggi.AddHours(10), oggi, oggi.AddHours(11), oggi.AddDays(-30), oggi.AddHours(12))
-        Dim dipe As New DIPE()
-        dipe.Show()
+        ' log_file: every LOG row, then a user's rows between two dates.
         Dim lf As New log_file With {.AZI_Codice = "0001", .AZI_User = "mario", .MdiParent = dipe}
         lf.Show()
         Assert.Equal(4, lf.grd_log.RowCount)
-        Assert.Equal({"luca", "mario"}, lf.edit_UTENTE.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("UT_NOME"))).OrderBy(Function(s) s))
+        Assert.Equal({"admin", "luca", "mario"}, lf.edit_UTENTE.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("UT_NOME"))).OrderBy(Function(s) s))
 
         ' By user and dates: mario's rows of the last week.
         lf.edit_UTENTE.Text = "mario"
@@ -78,7 +70,7 @@ Public Class UtentiTests
 
         ' Delete: the rows shown are removed from LOG.
         lf.btn_elimina.PerformClick()
-        Assert.Equal("Accesso,Vecchio", Valore(db, "SELECT GROUP_CONCAT(LOG_DES) FROM (SELECT LOG_DES FROM LOG ORDER BY ID)"))
+        Assert.Equal("Vecchio,Aggiornamento password", Valore(db, "SELECT GROUP_CONCAT(LOG_DES) FROM (SELECT LOG_DES FROM LOG ORDER BY ID)"))
         Assert.Equal(0, lf.grd_log.RowCount)
 
         ' A user without rows in the range finds nothing, and there is nothing to print.
