@@ -1,3 +1,4 @@
+Imports System.IO
 Imports Dip
 
 Public Class FinestraPrincipaleTests
@@ -33,6 +34,38 @@ Public Class FinestraPrincipaleTests
         Chiama(dipe, "InfoToolStripMenuItem_Click", dipe, EventArgs.Empty)
         Dim finestra = Assert.IsType(Of info)(Assert.Single(dipe.MdiChildren))
         Assert.Matches("^Versione \d+\.\d+\.\d+$", finestra.lbl_versione.Text)
+        Assert.Empty(Errori)
+    End Sub
+    <Fact>
+    Public Sub OgniVoceApreIlSuoModuloUnaVolta()
+        Nuovo()
+        ' A company whose folder has not been made yet: Load makes its files from the templates.
+        Sql(AZIENDE, "INSERT INTO AZIENDE (AZCOD, AZRAG) VALUES ('0003', 'Gamma snc')")
+        G_azi = "0003"
+        G_rag = "Gamma snc"
+        assegnadir()
+        AZI_User = "mario"
+        Dim dipe As New DIPE()
+        dipe.Show()
+        Assert.Equal("Ge.A.Net - Azienda: Gamma snc", dipe.Text)
+        Assert.True(File.Exists("c:\brinebex.net\arc\0003\GEADB.MDB"))
+        Assert.True(File.Exists("c:\brinebex.net\arc\0003\EVSAZA.mdb"))
+        Dim voci = {"Anagrafica Azienda", "Anagrafica Dipendenti", "Presenze", "Planning", "Tabella orari", "Backup", "Utenti", "Progressivi"}
+        Assert.Equal(voci, dipe.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        ' Each item opens its window as a child; a second double click focuses it.
+        For Each voce In voci
+            For Each i As ListViewItem In dipe.ListView1.Items
+                i.Selected = (i.Text = voce)
+            Next
+            Dialoghi(Sub() Chiama(dipe.ListView1, "OnDoubleClick", EventArgs.Empty))
+            Dialoghi(Sub() Chiama(dipe.ListView1, "OnDoubleClick", EventArgs.Empty))
+        Next
+        Assert.Equal(voci, dipe.MdiChildren.Select(Function(f) f.Text))
+        ' The company and the user are handed on.
+        For Each f As Object In dipe.MdiChildren.Skip(1)
+            Assert.Equal("0003", f.AZI_Codice)
+            Assert.Equal("mario", f.AZI_User)
+        Next
         Assert.Empty(Errori)
     End Sub
 End Class

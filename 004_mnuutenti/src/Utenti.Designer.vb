@@ -200,7 +200,7 @@ Partial Class utenti
         Me.MinimumSize = New System.Drawing.Size(339, 270)
         Me.Name = "utenti"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Password"
+        Me.Text = "Utenti"
         Me.ToolStrip1.ResumeLayout(False)
         Me.ToolStrip1.PerformLayout()
         CType(Me.UTENTIBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
