@@ -377,6 +377,8 @@ Public Class aziende2
         ' In new-record mode, saving also creates the company's ledger defaults, its folder and
         ' its database copy. In view mode, saving only writes the edits and deletions made while
         ' browsing.
+        ' Validating the fields writes their text into the bound row (Mono's EndEdit does not).
+        Me.ValidateChildren()
         If G_azinew = True Then
             ' EndEdit pushes the text box values into the pending row. Without it, Update would
             ' not see the last typed values or the new row.

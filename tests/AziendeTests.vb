@@ -1,0 +1,46 @@
+Imports System.IO
+Imports Dip
+
+Public Class AziendeTests
+
+    <Fact>
+    Public Sub AnagraficaAziendaSfogliaAggiungeCambiaElimina()
+        Nuovo()
+        Azienda("0002", "Beta spa")
+        Azienda("0001", "Alfa srl")
+        AZI_User = "mario"
+        Dip.DIPE.DefInstance = Nothing
+        Dim principale = Dip.DIPE.DefInstance
+        principale.Show()
+        principale.ListView1.Items(0).Selected = True
+        Chiama(principale.ListView1, "OnDoubleClick", EventArgs.Empty)
+        Dim azi = Assert.IsType(Of aziende2)(Assert.Single(principale.MdiChildren))
+        ' Browse.
+        azi.btnLoad.PerformClick()
+        Assert.Equal("1 di  2", azi.lblNavLocation.Text)
+        Assert.Equal("Beta spa", azi.editAZRAG.Text)
+        azi.btnNavNext.PerformClick()
+        Assert.Equal("0001", azi.editAZCOD.Text)
+        azi.btnLoad.PerformClick()
+        ' New company: the next code, its accounts, folder and database.
+        azi.btn_nuovo.PerformClick()
+        Assert.Equal("0003", azi.editAZCOD.Text)
+        Assert.Equal({"Fase nuovo inserimento iniziata"}, Dialoghi(Sub() azi.btn_nuovo.PerformClick()))
+        azi.editAZRAG.Text = "Gamma snc"
+        Assert.Empty(Dialoghi(Sub() azi.btn_salva.PerformClick()))
+        Assert.Equal("Gamma snc", Valore(AZIENDE, "SELECT AZRAG FROM AZIENDE WHERE AZCOD = '0003'"))
+        Assert.Equal("12.030.00001", Valore(AZIENDE, "SELECT CO_CASSA FROM PERSCONTA WHERE CO_AZCOD = '0003'"))
+        Assert.True(File.Exists("c:\brinebex.net\arc\0003\GEADB.MDB"))
+        ' Change it, then delete it.
+        azi.btnLoad.PerformClick()
+        azi.btnLast.PerformClick()
+        Assert.Equal("3 di  3", azi.lblNavLocation.Text)
+        azi.editAZRAG.Text = "Gamma sas"
+        azi.btn_salva.PerformClick()
+        Assert.Equal("Gamma sas", Valore(AZIENDE, "SELECT AZRAG FROM AZIENDE WHERE AZCOD = '0003'"))
+        azi.btnDelete.PerformClick()
+        azi.btn_salva.PerformClick()
+        Assert.Equal(2L, Valore(AZIENDE, "SELECT COUNT(*) FROM AZIENDE"))
+        Assert.Empty(Errori)
+    End Sub
+End Class
