@@ -1,10 +1,19 @@
+Imports Dip
+
 Public Class LicenzaTests
 
     <Fact>
     Public Sub LaVerificaDiLicenzaRifiutaUnaMacchinaSenzaInstallazione()
-        ' init_brinebex reads the installed version first (versione.leggiver, in controllacopia):
-        ' with no installation in the registry the check stops there and nothing goes on.
-        Dim ex = Assert.ThrowsAny(Of Exception)(Sub() Call New versione().leggiver())
-        Assert.Contains("leggiver", ex.StackTrace)
+        Nuovo()
+        Azienda("0001", "Alfa srl")
+        Dim login As New init_brinebex()
+        login.Show()
+        ' controllacopia reads the installed version first (versione.leggiver): with no installation
+        ' in the registry the check stops there, and the company list is never filled.
+        Dim ex = Assert.Single(Errori)
+        Assert.Contains("versione.leggiver", ex.StackTrace)
+        Assert.Contains("init_brinebex.controllacopia", ex.StackTrace)
+        Assert.Equal(0, login.AziendeDataSet.AZIENDE.Count)
+        Assert.False(DIPE.DefInstance.Visible)
     End Sub
 End Class
