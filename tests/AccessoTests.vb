@@ -32,8 +32,11 @@ Public Class AccessoTests
         Assert.Empty(Dialoghi(Sub() Chiama(login.Command1, "OnClick", EventArgs.Empty)))
         Assert.True(CBool(Valore(gea, "SELECT UT_ATTIVO FROM UTENTI WHERE UT_NOME = 'mario'")))
         Assert.Equal("mario", AZI_User)
-        Assert.True(DIPE.DefInstance.Visible)
-        Assert.Equal("Ge.A.Net - Azienda: Alfa srl", DIPE.DefInstance.Text)
+        Dim principale = DIPE.DefInstance
+        ' The next tests start with no main window (it stays open: closing it ends the program).
+        DIPE.DefInstance = Nothing
+        Assert.True(principale.Visible)
+        Assert.Equal("Ge.A.Net - Azienda: Alfa srl", principale.Text)
         Assert.Empty(Errori)
     End Sub
 End Class

@@ -9,8 +9,7 @@ Public Class AziendeTests
         Azienda("0002", "Beta spa")
         Azienda("0001", "Alfa srl")
         AZI_User = "mario"
-        Dip.DIPE.DefInstance = Nothing
-        Dim principale = Dip.DIPE.DefInstance
+        Dim principale As New DIPE()
         principale.Show()
         principale.ListView1.Items(0).Selected = True
         Chiama(principale.ListView1, "OnDoubleClick", EventArgs.Empty)
