@@ -179,6 +179,10 @@ Public Class dipendenti
             ' reads as 0, including non-numeric text, clears the code box and leaves navigation
             ' unchanged.
             D_ragsoc = editNOME.Text
+            Dim dlg_dipe As New Dia_dipe
+            dlg_dipe.AZI_codice = G_azi
+            dlg_dipe.AZI_user = Me.AZI_user
+            dlg_dipe.ShowDialog()
             editCODICE.Text = D_codcli
             If Val(editCODICE.Text) = 0 Then
                 editCODICE.Text = ""
@@ -286,7 +290,6 @@ Public Class dipendenti
         ' CODDIPE holds one counter row keyed "DIP". Here the code is only a preview, and the
         ' counter is not advanced until save.
         rs01tmp = db1.OpenRecordset("CODDIPE")
-        rs01tmp.MoveFirst()
         If rs01tmp.NoMatch = True Or rs01tmp.EOF = True Then
             ' busta["NUMDIP"] e' vuoto
             ' va inizializzato a 1
@@ -298,7 +301,7 @@ Public Class dipendenti
             rs01tmp.Close()
             db1.Close()
         Else
-            editCODICE.Text = rs01tmp.Fields("NUMDIP").Value + 1
+            editCODICE.Text = rs01tmp.Fields("NUMDIP").Value
             rs01tmp.Close()
             db1.Close()
         End If
