@@ -41,6 +41,8 @@ Public Class Dia_cantieri
 
         ' Clears rows left from an earlier search before refilling.
         Me.CantieriDS.Clear()
+        ' A client with more than one site comes back once per site, as in the name searches.
+        Me.CantieriDS.EnforceConstraints = False
 
         edit_cliente.Focus()
         If Val(CustomerID) <> 0 Then
@@ -48,7 +50,7 @@ Public Class Dia_cantieri
             CLIENTITableAdapter1.FillCODCLI(CantieriDS.CLIENTI, D_codcli)
             CLIENTIBindingSource1.Filter = "CODCLI = " & D_codcli
             grd_clienti.Refresh()
-            I = grd_clienti.RowCount - 1
+            I = grd_clienti.RowCount
             If I = 0 Then
                 MsgBox("Codice cliente inesistente", vbOKOnly)
                 P_codcli = 0
@@ -73,7 +75,7 @@ Public Class Dia_cantieri
             Exit Sub
         End If
 
-        If Trim(D_ragsoc) <> "" Then
+        If Trim(CustomerID) <> "" Then
             D_ragsoc = CustomerID
             testo = Replace(CustomerID, "'", "''")
             ' The range D_ragsoc to D_ragsoc & "z" selects names starting with that text.
