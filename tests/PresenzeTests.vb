@@ -5,103 +5,104 @@ Imports mnu_dipe
 
 Public Class PresenzeTests
 
-    Private Shared Function Apri(ByVal nome As String) As Form
-        Dim dipe As New DIPE()
-        dipe.Show()
-        Dim voce = dipe.ListView1.Items.Cast(Of ListViewItem).First(Function(v) v.Text = nome)
-        voce.Selected = True
-        Chiama(dipe, "ListView1_DoubleClick", dipe.ListView1, EventArgs.Empty)
-        Return dipe.MdiChildren.Single()
-    End Function
-
     <Fact>
-    Public Sub PresenzeRegistraEntrataEUscita()
+    Public Sub PresenzeRegistraCercaImportaEdEsporta()
         Nuovo()
         Dim geadb = Azienda("0001", "Alfa srl")
         Sql(geadb, "INSERT INTO DIPENDENTI (DI_COD, DI_NOME) VALUES (1, 'Rossi Mario')")
-        Dim r = Assert.IsType(Of regpre)(Apri("Presenze"))
-        Dim testi = Dialoghi(Sub() Chiama(r, "editCODE_KeyDown", r.editCODE, New KeyEventArgs(Keys.F3)),
-                             Sub(f) CType(f, Dia_dipe).OK_Button.PerformClick())
-        Console.WriteLine("F3: " & String.Join("|", testi) & " code=" & r.editCODE.Text & " nome=" & r.lbl_nome.Text)
-        Sql("c:\brinebex.net\arc\0001\EVSAZA.mdb", "INSERT INTO CLIENTI (CODCLI, RAGCLI) VALUES (5, 'Rossi Costruzioni')")
-        Sql("c:\brinebex.net\arc\0001\EVSAZA.mdb", "INSERT INTO CL_LOCALITA (LO_CODCLI, LO_INDI, LO_CITTA) VALUES (5, 'Via Roma 1', 'Milano')")
-        testi = Dialoghi(Sub() Chiama(r, "editCOMMESSA_KeyDown", r.editCOMMESSA, New KeyEventArgs(Keys.F3)),
-                             Sub(f)
-                                 Dim c = CType(f, Dia_cantieri)
-                                 c.edit_cliente.Text = "R"
-                                 c.Button1.PerformClick()
-                             End Sub)
-        Console.WriteLine("F3c: " & String.Join("|", testi) & " loid=" & r.editLOID.Text & " comm=" & r.editCOMMESSA.Text)
+        Dim dipe As New DIPE()
+        dipe.Show()
+        dipe.ListView1.Items.Cast(Of ListViewItem).First(Function(v) v.Text = "Presenze").Selected = True
+        Chiama(dipe, "ListView1_DoubleClick", dipe.ListView1, EventArgs.Empty)
+        Dim r = Assert.IsType(Of regpre)(dipe.MdiChildren.Single())
+
+        ' F3 on the code: the employee chosen in Dia_dipe, as company + 4-digit number.
+        Dialoghi(Sub() Chiama(r, "editCODE_KeyDown", r.editCODE, New KeyEventArgs(Keys.F3)),
+                 Sub(f) CType(f, Dia_dipe).OK_Button.PerformClick())
+        Assert.Equal({"00010001", "Rossi Mario", "0001"}, {r.editCODE.Text, r.lbl_nome.Text, r.lbl_azi.Text})
+        ' F3 on the work site: the site chosen in Dia_cantieri (EVSAZA.mdb made by DIPE's mod_db).
+        Dim evsaza = "c:\brinebex.net\arc\0001\EVSAZA.mdb"
+        Sql(evsaza, "INSERT INTO CLIENTI (CODCLI, RAGCLI) VALUES (5, 'Rossi Costruzioni')")
+        Sql(evsaza, "INSERT INTO CL_LOCALITA (LO_CODCLI, LO_INDI, LO_CITTA) VALUES (5, 'Via Roma 1', 'Milano')")
+        Dialoghi(Sub() Chiama(r, "editCOMMESSA_KeyDown", r.editCOMMESSA, New KeyEventArgs(Keys.F3)),
+                 Sub(f)
+                     CType(f, Dia_cantieri).edit_cliente.Text = "R"
+                     CType(f, Dia_cantieri).Button1.PerformClick()
+                 End Sub)
+        Assert.Equal({"1", "Via Roma 1"}, {r.editLOID.Text, r.editCOMMESSA.Text})
+
+        ' Salva: the entry opens the day's row, the exit closes it with the minutes worked.
+        r.dt1.Value = #3/16/2026#
+        r.dt2.Value = #3/16/2026#
         r.edit_ORAIN.Text = "08:00"
         r.edit_ORAOUT.Text = "16:30"
-        Console.WriteLine("dt1=" & r.dt1.Text)
-        testi = Dialoghi(Sub() r.btn_salva.PerformClick())
-        Console.WriteLine("salva: " & String.Join("|", testi))
-        Console.WriteLine("PLAN: " & CStr(Valore(geadb, "SELECT group_concat(PL_ID || ',' || PL_ID1 || ',' || PL_BOOK1 || ',' || PL_STATO1 || ',' || PL_ID2 || ',' || PL_BOOK2 || ',' || PL_STATO2 || ',' || ifnull(PL_LUOGO,'-'), ';') FROM PLAN")))
-        Dim file = Path.Combine(Path.GetTempPath(), "imp" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(file)
-        file = Path.Combine(file, "0001.txt")
-        IO.File.WriteAllLines(file, {"00010001Rossi Mario Giuseppe", "00010002Bianchi Luca"})
-        testi = Dialoghi(Sub() r.btn_importa.PerformClick(), Sub(f) ScegliFile(r.Apri, file))
-        Console.WriteLine("imp: " & String.Join("|", testi) & " DIP: " & CStr(Valore(geadb, "SELECT group_concat(DI_COD || ',' || DI_NOME, ';') FROM DIPENDENTI")))
-        Dim cartella = Path.GetDirectoryName(file)
-        Try
-            testi = Dialoghi(Sub() r.btn_esporta.PerformClick(), Sub(f)
-                                                                    r.Folder.SelectedPath = cartella
-                                                                    Scelte.Campo(Of Button)(r.Folder, "okButton").PerformClick()
-                                                                End Sub)
-            Console.WriteLine("exp: " & String.Join("|", testi))
-        Catch ex As Exception
-            Console.WriteLine("exp EX: " & ex.ToString())
-        End Try
-        For Each e In Errori
-            Console.WriteLine(e.ToString())
-        Next
+        r.btn_salva.PerformClick()
+        Assert.Equal("00012603160800|O|2603160800|E|510|2603161630|U|Via Roma 1", Valore(geadb, "SELECT PL_ID || '|' || PL_ID1 || '|' || PL_BOOK1 || '|' || PL_STATO1 || '|' || PL_ID2 || '|' || PL_BOOK2 || '|' || PL_STATO2 || '|' || PL_LUOGO FROM PLAN"))
+        Assert.Equal("", r.editCODE.Text)
+
+        ' Import of the employees list that dipendenti exports (<company>.txt: company, number, name).
+        Dim cartella = Path.Combine(Path.GetTempPath(), "pres-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(cartella)
+        File.WriteAllLines(Path.Combine(cartella, "0001.txt"), {"00010001" & "Rossi Mario Giuseppe".PadRight(40), "00010002" & "Bianchi Luca".PadRight(40)})
+        Dialoghi(Sub() r.btn_importa.PerformClick(), Sub(f) ScegliFile(r.Apri, Path.Combine(cartella, "0001.txt")))
+        Assert.Equal("1:Rossi Mario Giuseppe,2:Bianchi Luca", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME) FROM (SELECT * FROM DIPENDENTI ORDER BY DI_COD)"))
+        ' A file named after a company that has no folder is refused with the database's message.
+        File.WriteAllText(Path.Combine(cartella, "9999.txt"), "00019999Nessuno")
+        Assert.Contains(">>> Could not find file 'c:\brinebex.net\arc\9999\GEADB.MDB'.",
+                        Dialoghi(Sub() r.btn_importa.PerformClick(), Sub(f) ScegliFile(r.Apri, Path.Combine(cartella, "9999.txt"))))
+
+        ' Export walks the folders of C:\BRINEBEX.NET\ARC\: a Windows folder that this file system
+        ' does not have (the company folders here are single names such as c:\brinebex.net\arc\0001).
+        r.Folder.SelectedPath = cartella
+        Assert.Throws(Of DirectoryNotFoundException)(Sub() Dialoghi(Sub() r.btn_esporta.PerformClick(), Sub(f) Campo(Of Button)(r.Folder, "okButton").PerformClick()))
+        Assert.Empty(Errori)
     End Sub
 
     <Fact>
-    Public Sub RilevaRegistraIlCodiceDigitato()
+    Public Sub RilevaRegistraIlCodiceDigitatoCercaEImporta()
         Nuovo()
         Dim geadb = Azienda("0002", "Beta spa")
+        File.Copy("c:\brinebex.net\arc\arc\evsaza.mdb", "c:\brinebex.net\arc\0002\EVSAZA.mdb")
         Sql(geadb, "INSERT INTO DIPENDENTI (DI_COD, DI_NOME) VALUES (7, 'Verdi Anna')")
+        ' A calling program opens the library screen with the company and the user.
         Dim r As New rileva With {.AZI_Codice = "0002", .AZI_user = "mario"}
         r.Show()
+        r.dt1.Value = #3/16/2026#
+
+        ' Typed code and Enter: the entry; typed code and Registra: the exit with the minutes.
         r.editCODE.Text = "00020007"
         r.edit_ORA.Text = "07:30"
-        Dim testi = Dialoghi(Sub() Chiama(r, "editCODE_KeyDown", r.editCODE, New KeyEventArgs(Keys.Enter)))
-        Console.WriteLine("R1: " & String.Join("|", testi) & " nome=" & r.lbl_nome.Text & " ora=" & r.edit_ORA.Text & " code=" & r.editCODE.Text)
+        Assert.Equal({"Registrazione effettuata"}, Dialoghi(Sub() Chiama(r, "editCODE_KeyDown", r.editCODE, New KeyEventArgs(Keys.Enter))))
+        Assert.Equal("0", Valore(geadb, "SELECT PL_ID2 FROM PLAN WHERE PL_ID = '00072603160730'"))
         r.editCODE.Text = "00020007"
         r.edit_ORA.Text = "15:45"
-        testi = Dialoghi(Sub() r.btn_registra.PerformClick())
-        Console.WriteLine("R2: " & String.Join("|", testi) & " nome=" & r.lbl_nome.Text & " ora=" & r.edit_ORA.Text & " code=" & r.editCODE.Text)
-        Console.WriteLine("PLAN: " & CStr(Valore(geadb, "SELECT group_concat(PL_ID || ',' || PL_ID1 || ',' || PL_BOOK1 || ',' || PL_STATO1 || ',' || PL_ID2 || ',' || PL_BOOK2 || ',' || PL_STATO2 || ',' || ifnull(PL_LUOGO,'-'), ';') FROM PLAN")))
-        testi = Dialoghi(Sub() Chiama(r, "editCODE_KeyDown", r.editCODE, New KeyEventArgs(Keys.F3)),
-                             Sub(f) CType(f, Dia_dipe).OK_Button.PerformClick())
-        Console.WriteLine("F3: " & String.Join("|", testi) & " code=" & r.editCODE.Text & " nome=" & r.lbl_nome.Text)
-        testi = Dialoghi(Sub() Chiama(r, "editCOMMESSA_KeyDown", r.editCOMMESSA, New KeyEventArgs(Keys.F3)),
-                             Sub(f) CType(f, Dia_cantieri).Button2.PerformClick())
-        Console.WriteLine("F3c: " & String.Join("|", testi) & " loid=" & r.editLOID.Text & " comm=" & r.editCOMMESSA.Text)
-        Dim file = Path.Combine(Path.GetTempPath(), "imp" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(file)
-        file = Path.Combine(file, "0002.txt")
-        IO.File.WriteAllLines(file, {"00020007Verdi Anna Maria", "00020008Neri Paolo"})
-        testi = Dialoghi(Sub() Chiama(r, "btn_importa_Click", r.btn_importa, EventArgs.Empty), Sub(f) ScegliFile(r.Apri, file))
-        Console.WriteLine("imp: " & String.Join("|", testi) & " DIP: " & CStr(Valore(geadb, "SELECT group_concat(DI_COD || ',' || DI_NOME, ';') FROM DIPENDENTI")))
-        IO.File.WriteAllText(Path.Combine(Path.GetDirectoryName(file), "9999.txt"), "00019999Nessuno")
-        testi = Dialoghi(Sub() Chiama(r, "btn_importa_Click", r.btn_importa, EventArgs.Empty), Sub(f) ScegliFile(r.Apri, Path.Combine(Path.GetDirectoryName(file), "9999.txt")))
-        Console.WriteLine("imp2: " & String.Join("|", testi))
-        Try
-            testi = Dialoghi(Sub() Chiama(r, "btn_esporta_Click", r.btn_esporta, EventArgs.Empty), Sub(f) Scelte.Campo(Of Button)(r.Folder, "okButton").PerformClick())
-            Console.WriteLine("exp: " & String.Join("|", testi))
-        Catch ex As Exception
-            Console.WriteLine("exp EX: " & ex.ToString())
-        End Try
-        For Each e In Errori
-            Console.WriteLine(e.ToString())
-        Next
+        r.btn_registra.PerformClick()
+        Assert.Equal("00072603160730|2603160730|E|495|2603161545|U", Valore(geadb, "SELECT PL_ID || '|' || PL_BOOK1 || '|' || PL_STATO1 || '|' || PL_ID2 || '|' || PL_BOOK2 || '|' || PL_STATO2 FROM PLAN"))
+
+        ' The searches: employee (Dia_dipe) and work site (Dia_cantieri).
+        Dialoghi(Sub() Chiama(r, "editCODE_KeyDown", r.editCODE, New KeyEventArgs(Keys.F3)),
+                 Sub(f) CType(f, Dia_dipe).OK_Button.PerformClick())
+        Assert.Equal({"00020007", "Verdi Anna"}, {r.editCODE.Text, r.lbl_nome.Text})
+        Sql("c:\brinebex.net\arc\0002\EVSAZA.mdb", "INSERT INTO CLIENTI (CODCLI, RAGCLI) VALUES (3, 'Edil Sud')")
+        Sql("c:\brinebex.net\arc\0002\EVSAZA.mdb", "INSERT INTO CL_LOCALITA (LO_CODCLI, LO_INDI, LO_CITTA) VALUES (3, 'Via Napoli 4', 'Bari')")
+        Dialoghi(Sub() Chiama(r, "editCOMMESSA_KeyDown", r.editCOMMESSA, New KeyEventArgs(Keys.F3)),
+                 Sub(f)
+                     CType(f, Dia_cantieri).edit_cliente.Text = "E"
+                     CType(f, Dia_cantieri).Button1.PerformClick()
+                 End Sub)
+        Assert.Equal({"1", "Via Napoli 4"}, {r.editLOID.Text, r.editCOMMESSA.Text})
+
+        ' Import (its button is disabled in the designer, as the keypad is: run by its handler).
+        Dim cartella = Path.Combine(Path.GetTempPath(), "ril-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(cartella)
+        File.WriteAllLines(Path.Combine(cartella, "0002.txt"), {"00020007" & "Verdi Anna Maria".PadRight(40), "00020008" & "Neri Paolo".PadRight(40)})
+        Dialoghi(Sub() Chiama(r, "btn_importa_Click", r.btn_importa, EventArgs.Empty), Sub(f) ScegliFile(r.Apri, Path.Combine(cartella, "0002.txt")))
+        Assert.Equal("7:Verdi Anna Maria,8:Neri Paolo", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME) FROM (SELECT * FROM DIPENDENTI ORDER BY DI_COD)"))
+        Assert.Empty(Errori)
     End Sub
 End Class
 
+''' <summary>Answers Mono's own file and folder dialogs as a user would (name typed, Open / OK pressed).</summary>
 Friend Module Scelte
     Function Campo(Of TC)(ByVal o As Object, ByVal nome As String) As TC
         Dim t = o.GetType()
@@ -110,6 +111,7 @@ Friend Module Scelte
         End While
         Return CType(t.GetField(nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o), TC)
     End Function
+
     Sub ScegliFile(ByVal d As FileDialog, ByVal percorso As String)
         Campo(Of ComboBox)(d, "fileNameComboBox").Text = percorso
         Campo(Of Button)(d, "openSaveButton").PerformClick()

@@ -486,8 +486,9 @@ Partial Public Class regpre
 
             Dim nome As String
 
-            ' The name is characters 5 to 44 of the line, trimmed.
-            nome = Trim(Mid(rline, 5, 40))
+            ' The name is the 40 characters after the number (characters 9 to 48), trimmed, as the
+            ' list export of dipendenti writes them.
+            nome = Trim(Mid(rline, 9, 40))
             ' An existing employee only gets the name updated. A new code is added with code and
             ' name.
             rs1.Seek("=", idip)

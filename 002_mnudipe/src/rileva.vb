@@ -479,13 +479,13 @@ Public Class rileva
             End Try
 
             Try
-                ' Characters 5 to 8 of each line are the employee number. The stored name is 40
-                ' characters starting at the same position, so it includes that number.
+                ' Characters 5 to 8 of each line are the employee number; the name is the 40
+                ' characters after it, as the list export of dipendenti writes them.
                 dipen1 = Mid(rec_input, 5, 4)
             Catch ex As Exception
                 MsgBox(">>> " & Err.Description)
             End Try
-            codice = Trim(Mid(rec_input, 5, 40))
+            codice = Trim(Mid(rec_input, 9, 40))
 
             ' Seek needs the PrimaryKey index set above. A match is renamed, and a missing
             ' employee is added.
@@ -676,5 +676,9 @@ Public Class rileva
 
     Private Sub editCOMMESSA_TextChanged(sender As Object, e As EventArgs) Handles editCOMMESSA.TextChanged
 
+    End Sub
+
+    Private Sub btn_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_help.Click
+        Help.ShowHelp(Me.Parent, "c:\brinebex.net\Help\dipe.chm", "dip_rilevpre.html")
     End Sub
 End Class
