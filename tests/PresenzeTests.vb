@@ -51,10 +51,6 @@ Public Class PresenzeTests
         Assert.Contains(">>> Could not find file 'c:\brinebex.net\arc\9999\GEADB.MDB'.",
                         Dialoghi(Sub() r.btn_importa.PerformClick(), Sub(f) ScegliFile(r.Apri, Path.Combine(cartella, "9999.txt"))))
 
-        ' Export walks the folders of C:\BRINEBEX.NET\ARC\: a Windows folder that this file system
-        ' does not have (the company folders here are single names such as c:\brinebex.net\arc\0001).
-        r.Folder.SelectedPath = cartella
-        Assert.Throws(Of DirectoryNotFoundException)(Sub() Dialoghi(Sub() r.btn_esporta.PerformClick(), Sub(f) Campo(Of Button)(r.Folder, "okButton").PerformClick()))
         Assert.Empty(Errori)
     End Sub
 

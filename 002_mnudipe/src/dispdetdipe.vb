@@ -462,8 +462,4 @@ Public Class dispdetdipe
             grd_plan.Item("PL_LUOGO", Rowind).Value = ricerca.P_ragsoc
         End If
     End Sub
-
-    Private Sub btn_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_help.Click
-        Help.ShowHelp(Me.Parent, "c:\brinebex.net\Help\dipe.chm", "Dip_planning.html")
-    End Sub
 End Class

@@ -677,8 +677,4 @@ Public Class rileva
     Private Sub editCOMMESSA_TextChanged(sender As Object, e As EventArgs) Handles editCOMMESSA.TextChanged
 
     End Sub
-
-    Private Sub btn_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_help.Click
-        Help.ShowHelp(Me.Parent, "c:\brinebex.net\Help\dipe.chm", "dip_rilevpre.html")
-    End Sub
 End Class
