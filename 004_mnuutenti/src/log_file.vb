@@ -46,7 +46,7 @@ Public Class log_file
         rownum = grd_log.RowCount - 1
 
 
-        If rownum <= 0 Then
+        If rownum < 0 Then
             MsgBox("Nulla da stampare", MsgBoxStyle.Information, "Liste")
             l_file.Close()
             sdb.Close()
