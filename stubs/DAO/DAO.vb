@@ -7,7 +7,6 @@
 ' SHORT, LONG, SINGLE, DOUBLE, CURRENCY, DATETIME, YESNO; an AutoNumber is INTEGER PRIMARY KEY
 ' AUTOINCREMENT); Jet's index NAME of table T is the SQLite index "T.NAME" (the primary key is
 ' "T.PrimaryKey"); dates are stored as 'yyyy-MM-dd HH:mm:ss', Yes/No as 1/0.
-Imports System.Data
 Imports System.Globalization
 Imports System.IO
 Imports System.Text
