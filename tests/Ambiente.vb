@@ -14,14 +14,19 @@ Public Module Ambiente
     Public Const STAMPE As String = "c:\brinebex.net\arc\STFATTURE.MDB"
     ''' <summary>Exceptions of the forms' event handlers, which Mono would show in a modal window.</summary>
     Public ReadOnly Errori As New List(Of Exception)
+    ''' <summary>The tests' folders, emptied at each run. Not /tmp itself: Mono's file dialog hangs when
+    ''' Open is pressed while it still draws the thumbnails of pictures in the folder listed.</summary>
+    Public ReadOnly Prove As String = Path.Combine(Path.GetTempPath(), "dipe-prove")
 
     Sub New()
+        If Directory.Exists(Prove) Then Directory.Delete(Prove, True)
+        Directory.CreateDirectory(Prove)
         AddHandler Application.ThreadException, Sub(s, e) Errori.Add(e.Exception)
     End Sub
 
     ''' <summary>A new working folder with the empty databases; it becomes the current folder.</summary>
     Public Sub Nuovo()
-        Dim cartella = Path.Combine(Path.GetTempPath(), "dipe-" & Guid.NewGuid().ToString("N"))
+        Dim cartella = Path.Combine(Prove, "dipe-" & Guid.NewGuid().ToString("N"))
         Dim p = Process.Start(New ProcessStartInfo("bash", """" & Path.Combine(Radice, "stubs", "installa.sh") & """ """ & cartella & """") With {.UseShellExecute = False, .RedirectStandardError = True})
         p.WaitForExit()
         Assert.True(p.ExitCode = 0, p.StandardError.ReadToEnd())

@@ -22,13 +22,13 @@ Public Class BackupTests
         bk.Show()
         Assert.Equal("0001", bk.lbl_codazi.Text)
         ' A short folder: the restore writes its path into LOG_DES, Text(50).
-        Dim cartella = Path.Combine(Path.GetTempPath(), "bk" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim cartella = Path.Combine(Prove, "bk" & Guid.NewGuid().ToString("N").Substring(0, 6))
         Directory.CreateDirectory(cartella)
         Try
             ' Backup: the file is named folder\0001_yyyymmdd_hhmm.mdb; here that is one file name beside the folder.
             bk.win_dir.SelectedPath = cartella
             Assert.Contains("Backup terminato", Dialoghi(Sub() bk.btn_backup.PerformClick(), Scegli(Nothing)))
-            Dim copia = Assert.Single(Directory.GetFiles(Path.GetTempPath(), Path.GetFileName(cartella) & "\0001_*.mdb"))
+            Dim copia = Assert.Single(Directory.GetFiles(Prove, Path.GetFileName(cartella) & "\0001_*.mdb"))
             Dim nome = copia.Substring(cartella.Length + 1)
             Assert.Matches("^0001_\d{8}_\d{4}\.mdb$", nome)
             Assert.Equal(1L, Valore(copia, "SELECT COUNT(*) FROM UTENTI"))
@@ -55,7 +55,7 @@ Public Class BackupTests
             Assert.Equal(2L, Valore(db, "SELECT COUNT(*) FROM LOG WHERE LOG_UTENTE = 'mario' AND LOG_DES IN ('Compattato database', ?)", "Ripristinato db: " & cartella))
             Assert.Empty(Errori)
         Finally
-            For Each f In Directory.GetFiles(Path.GetTempPath(), Path.GetFileName(cartella) & "*")
+            For Each f In Directory.GetFiles(Prove, Path.GetFileName(cartella) & "*")
                 File.Delete(f)
             Next
             Directory.Delete(cartella, True)

@@ -18,8 +18,9 @@ Public Class PlanningTests
         Dim p = Assert.IsType(Of planning0)(dipe.MdiChildren.Single())
 
         ' Import of the days that the Presenze export writes (<company>.txt, fixed columns).
-        Dim cartella = Path.Combine(Path.GetTempPath(), "plan-" & Guid.NewGuid().ToString("N"))
+        Dim cartella = Path.Combine(Prove, "plan-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(cartella)
+        p.Apri.InitialDirectory = cartella
         File.WriteAllLines(Path.Combine(cartella, "0001.txt"), {
             "00012603020800".PadRight(25) & "O".PadRight(7) & "2603020800E" & "630".PadRight(7) & "2603021830U",
             "00022603050600".PadRight(25) & "O".PadRight(7) & "2603050600E" & "480".PadRight(7) & "2603051400U"})

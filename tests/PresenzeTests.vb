@@ -41,8 +41,9 @@ Public Class PresenzeTests
         Assert.Equal("", r.editCODE.Text)
 
         ' Import of the employees list that dipendenti exports (<company>.txt: company, number, name).
-        Dim cartella = Path.Combine(Path.GetTempPath(), "pres-" & Guid.NewGuid().ToString("N"))
+        Dim cartella = Path.Combine(Prove, "pres-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(cartella)
+        r.Apri.InitialDirectory = cartella
         File.WriteAllLines(Path.Combine(cartella, "0001.txt"), {"00010001" & "Rossi Mario Giuseppe".PadRight(40), "00010002" & "Bianchi Luca".PadRight(40)})
         Dialoghi(Sub() r.btn_importa.PerformClick(), Sub(f) ScegliFile(r.Apri, Path.Combine(cartella, "0001.txt")))
         Assert.Equal("1:Rossi Mario Giuseppe,2:Bianchi Luca", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME) FROM (SELECT * FROM DIPENDENTI ORDER BY DI_COD)"))
@@ -89,8 +90,9 @@ Public Class PresenzeTests
         Assert.Equal({"1", "Via Napoli 4"}, {r.editLOID.Text, r.editCOMMESSA.Text})
 
         ' Import (its button is disabled in the designer, as the keypad is: run by its handler).
-        Dim cartella = Path.Combine(Path.GetTempPath(), "ril-" & Guid.NewGuid().ToString("N"))
+        Dim cartella = Path.Combine(Prove, "ril-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(cartella)
+        r.Apri.InitialDirectory = cartella
         File.WriteAllLines(Path.Combine(cartella, "0002.txt"), {"00020007" & "Verdi Anna Maria".PadRight(40), "00020008" & "Neri Paolo".PadRight(40)})
         Dialoghi(Sub() Chiama(r, "btn_importa_Click", r.btn_importa, EventArgs.Empty), Sub(f) ScegliFile(r.Apri, Path.Combine(cartella, "0002.txt")))
         Assert.Equal("7:Verdi Anna Maria,8:Neri Paolo", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME) FROM (SELECT * FROM DIPENDENTI ORDER BY DI_COD)"))
@@ -98,7 +100,9 @@ Public Class PresenzeTests
     End Sub
 End Class
 
-''' <summary>Answers Mono's own file and folder dialogs as a user would (name typed, Open / OK pressed).</summary>
+''' <summary>Answers Mono's own file and folder dialogs as a user would (name typed, Open / OK pressed).
+''' The file dialogs open in the file's folder: Open pressed while Mono still draws the thumbnails of
+''' pictures in the folder listed (/tmp, say) hangs the dialog.</summary>
 Friend Module Scelte
     Function Campo(Of TC)(ByVal o As Object, ByVal nome As String) As TC
         Dim t = o.GetType()
