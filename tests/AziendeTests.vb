@@ -26,14 +26,21 @@ Public Class AziendeTests
         Assert.Equal("0003", azi.editAZCOD.Text)
         Assert.Equal({"Fase nuovo inserimento iniziata"}, Dialoghi(Sub() azi.btn_nuovo.PerformClick()))
         azi.editAZRAG.Text = "Gamma snc"
+        azi.editFISINDIR.Text = "Via Verdi 3"
+        azi.editFISCITTA.Text = "Roma"
+        azi.editFISCAP.Text = "00100"
+        azi.editFISPR.Text = "RM"
         Assert.Empty(Dialoghi(Sub() azi.btn_salva.PerformClick()))
         Assert.Equal("Gamma snc", Valore(AZIENDE, "SELECT AZRAG FROM AZIENDE WHERE AZCOD = '0003'"))
+        Assert.Equal("Via Verdi 3|Roma|00100|RM", Valore(AZIENDE, "SELECT FIS_INDIR || '|' || FIS_CITTA || '|' || FIS_CAP || '|' || FIS_PR FROM AZIENDE WHERE AZCOD = '0003'"))
+        Assert.Equal({"", "", "", ""}, {azi.editFISINDIR.Text, azi.editFISCITTA.Text, azi.editFISCAP.Text, azi.editFISPR.Text})
         Assert.Equal("12.030.00001", Valore(AZIENDE, "SELECT CO_CASSA FROM PERSCONTA WHERE CO_AZCOD = '0003'"))
         Assert.True(File.Exists("c:\brinebex.net\arc\0003\GEADB.MDB"))
         ' Change it, then delete it.
         azi.btnLoad.PerformClick()
         azi.btnLast.PerformClick()
         Assert.Equal("3 di  3", azi.lblNavLocation.Text)
+        Assert.Equal({"Via Verdi 3", "Roma", "00100", "RM"}, {azi.editFISINDIR.Text, azi.editFISCITTA.Text, azi.editFISCAP.Text, azi.editFISPR.Text})
         azi.editAZRAG.Text = "Gamma sas"
         azi.btn_salva.PerformClick()
         Assert.Equal("Gamma sas", Valore(AZIENDE, "SELECT AZRAG FROM AZIENDE WHERE AZCOD = '0003'"))

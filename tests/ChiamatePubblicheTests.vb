@@ -30,13 +30,18 @@ Public Class ChiamatePubblicheTests
         Dim aperto = DAODBEngine_definst.OpenDatabase(AZIENDE)
         CreaEleCau()
         ' Percorso, company and year joined with no separator, as the routine names its file.
-        Dim db = "c:\brinebex.net\arc000125\GEADB.MDB"
+        Dim db = "c:\brinebex.net\arc000125\geadb.mdb"
         Assert.Equal(8L, Valore(db, "SELECT COUNT(*) FROM ELECAU"))
         Assert.Equal("VENDITA", Valore(db, "SELECT ELDES FROM ELECAU WHERE ELCOD = '20'"))
         Assert.Equal(1L, Valore(db, "SELECT COUNT(*) FROM sqlite_master WHERE type = 'index' AND sql LIKE '%ELECAU%ELCOD%'"))
         ' Once the file exists, nothing is made or added again.
         CreaEleCau()
         Assert.Equal(8L, Valore(db, "SELECT COUNT(*) FROM ELECAU"))
+        ' Nor by the other routines that build the year's database.
+        Dim fatto = File.ReadAllBytes(db)
+        CreaEleIva()
+        CreaFornitori()
+        Assert.Equal(fatto, File.ReadAllBytes(db))
         aperto.Close()
 
         ' The typed table adapters, on the files of company 0001.

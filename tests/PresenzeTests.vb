@@ -39,6 +39,12 @@ Public Class PresenzeTests
         r.btn_salva.PerformClick()
         Assert.Equal("00012603160800|O|2603160800|E|510|2603161630|U|Via Roma 1", Valore(geadb, "SELECT PL_ID || '|' || PL_ID1 || '|' || PL_BOOK1 || '|' || PL_STATO1 || '|' || PL_ID2 || '|' || PL_BOOK2 || '|' || PL_STATO2 || '|' || PL_LUOGO FROM PLAN"))
         Assert.Equal("", r.editCODE.Text)
+        ' The same entry saved again: the message, and the day's row as it was.
+        r.editCODE.Text = "00010001"
+        r.edit_ORAIN.Text = "08:00"
+        r.btn_salva.PerformClick()
+        Assert.Equal("Registrazione già effettuta", r.lbl_nome.Text)
+        Assert.Equal("00012603160800|O|2603160800|E|510|2603161630|U|Via Roma 1", Valore(geadb, "SELECT group_concat(PL_ID || '|' || PL_ID1 || '|' || PL_BOOK1 || '|' || PL_STATO1 || '|' || PL_ID2 || '|' || PL_BOOK2 || '|' || PL_STATO2 || '|' || PL_LUOGO) FROM PLAN"))
 
         ' Import of the employees list that dipendenti exports (<company>.txt: company, number, name).
         Dim cartella = Path.Combine(Prove, "pres-" & Guid.NewGuid().ToString("N"))

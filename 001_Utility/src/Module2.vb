@@ -299,9 +299,8 @@ Public Module Module2
         nomedir = Dir(Dbase, Microsoft.VisualBasic.FileAttribute.Normal)
         ' The file is built only if geadb.mdb is not there yet. CreaEleCau, CreaEleIva,
         ' CreaFatture, CreaFornitori, CreaMovMag, CreaPagamenti and CreaTabelle test and write the
-        ' same file (Windows ignores case, so GEADB.MDB is the same name). Whichever of them runs
-        ' first creates geadb.mdb with only its own tables, and the others then find the file and
-        ' do nothing.
+        ' same file. Whichever of them runs first creates geadb.mdb with only its own tables, and
+        ' the others then find the file and do nothing.
         If Len(Trim(nomedir)) = 0 Then
 
             MyWs = DAODBEngine_definst.Workspaces(0)
@@ -350,7 +349,7 @@ Public Module Module2
         If Len(Trim(nomedir)) = 0 Then
             MkDir(Percorso & Trim(G_azi) & Trim(G_ann))
         End If
-        Dbase = Percorso & Trim(G_azi) & Trim(G_ann) & "\GEADB.MDB"
+        Dbase = Percorso & Trim(G_azi) & Trim(G_ann) & "\geadb.mdb"
         nomedir = Dir(Dbase, Microsoft.VisualBasic.FileAttribute.Normal)
         ' Same rule as in CreaDepositi: ELECAU is made only if this routine is the first to create
         ' geadb.mdb.
@@ -680,7 +679,7 @@ Public Module Module2
         If Len(Trim(nomedir)) = 0 Then
             MkDir(Percorso & Trim(G_azi) & Trim(G_ann))
         End If
-        Dbase = Percorso & Trim(G_azi) & Trim(G_ann) & "\GEADB.MDB"
+        Dbase = Percorso & Trim(G_azi) & Trim(G_ann) & "\geadb.mdb"
         nomedir = Dir(Dbase, Microsoft.VisualBasic.FileAttribute.Normal)
         If Len(Trim(nomedir)) = 0 Then
 

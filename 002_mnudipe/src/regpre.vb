@@ -656,6 +656,8 @@ Partial Public Class regpre
     ''' </summary>
     Private Sub btn_salva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_salva.Click
         leggi_dip()
+        ' An entry already saved empties the code and leaves its message shown.
+        If Me.editCODE.Text = "" Then Exit Sub
         leggi_out()
         Me.lbl_azi.Text = ""
         Me.lbl_nome.Text = ""

@@ -273,6 +273,10 @@ Public Class aziende2
         Me.editRISNOT.DataBindings.Clear()
         Me.editRISPRE.DataBindings.Clear()
         Me.editDIRFILE.DataBindings.Clear()
+        Me.editFISINDIR.DataBindings.Clear()
+        Me.editFISCITTA.DataBindings.Clear()
+        Me.editFISCAP.DataBindings.Clear()
+        Me.editFISPR.DataBindings.Clear()
     End Sub
 
     Private Sub binda_campi()
@@ -298,6 +302,10 @@ Public Class aziende2
         Me.editRISNOT.DataBindings.Add("Text", AZIENDEBindingSource, "RISNOT")
         Me.editRISPRE.DataBindings.Add("Text", AZIENDEBindingSource, "RISPRE")
         Me.editDIRFILE.DataBindings.Add("Text", AZIENDEBindingSource, "DIRFILE")
+        Me.editFISINDIR.DataBindings.Add("Text", AZIENDEBindingSource, "FIS_INDIR")
+        Me.editFISCITTA.DataBindings.Add("Text", AZIENDEBindingSource, "FIS_CITTA")
+        Me.editFISCAP.DataBindings.Add("Text", AZIENDEBindingSource, "FIS_CAP")
+        Me.editFISPR.DataBindings.Add("Text", AZIENDEBindingSource, "FIS_PR")
     End Sub
     Private Sub azz_campi()
         editAZANN.Text = ""
@@ -321,6 +329,10 @@ Public Class aziende2
         editRISIMM.Text = ""
         editRISNOT.Text = ""
         editRISPRE.Text = ""
+        editFISINDIR.Text = ""
+        editFISCITTA.Text = ""
+        editFISCAP.Text = ""
+        editFISPR.Text = ""
     End Sub
 
     Private Sub btn_nuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_nuovo.Click
