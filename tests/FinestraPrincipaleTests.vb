@@ -12,17 +12,33 @@ Public Class FinestraPrincipaleTests
 
     <Fact>
     Public Sub LaChiusuraAnnullaApreIlBackupOTermina()
+        Nuovo()
+        Dim db = Azienda("0001", "Alfa srl")
+        Sql(db, "INSERT INTO UTENTI (UT_NOME) VALUES ('alfa')")
+        AZI_User = "mario"
         Dim dipe As New DIPE()
+        dipe.Show()
         ' Annulla: the window stays open and nothing opens.
         Assert.True(Chiudi(dipe, "btn_annulla").Cancel)
         Assert.Empty(dipe.MdiChildren)
         ' Backup: the backup window opens as a child and the window stays open.
         Assert.True(Chiudi(dipe, "btn_backup").Cancel)
-        Assert.IsType(Of backup)(Assert.Single(dipe.MdiChildren))
+        Dim bk = Assert.IsType(Of backup)(Assert.Single(dipe.MdiChildren))
+        ' It works on the current company: its code shown, its database copied into the folder chosen.
+        Assert.Equal("0001", bk.lbl_codazi.Text)
+        Dim cartella = Path.Combine(Prove, "ch" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Directory.CreateDirectory(cartella)
+        bk.win_dir.SelectedPath = cartella
+        Assert.Contains("Backup terminato", Dialoghi(Sub() bk.btn_backup.PerformClick(), Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()))
+        Dim copia = Assert.Single(Directory.GetFiles(cartella))
+        Assert.Matches("^0001_\d{8}_\d{4}\.mdb$", Path.GetFileName(copia))
+        Assert.Equal("alfa", Valore(copia, "SELECT GROUP_CONCAT(UT_NOME) FROM UTENTI"))
+        Assert.Equal(1L, Valore(db, "SELECT COUNT(*) FROM LOG WHERE LOG_UTENTE = 'mario' AND LOG_DES LIKE 'Backup: 0001_%'"))
         ' Esci gives "END", on which DIPE ends the program.
         Dim da As New Dia_chiusura()
         Dialoghi(Sub() da.ShowDialog(), Sub(f) CType(f.Controls("btn_esci"), Button).PerformClick())
         Assert.Equal("END", da.P_chiusura)
+        Assert.Empty(Errori)
     End Sub
 
     <Fact>

@@ -62,6 +62,7 @@ Friend Class DIPE
         If da.P_chiusura = "BACKUP" Then
             Dim oform As backup
             oform = New backup
+            oform.AZI_Codice = G_azi
             oform.AZI_User = AZI_User
             oform.MdiParent = Me
             oform.Show()
