@@ -25,24 +25,18 @@ Public Class BackupTests
         Dim cartella = Path.Combine(Prove, "bk" & Guid.NewGuid().ToString("N").Substring(0, 6))
         Directory.CreateDirectory(cartella)
         Try
-            ' Backup: the file is named folder\0001_yyyymmdd_hhmm.mdb; here that is one file name beside the folder.
+            ' Backup: the file 0001_yyyymmdd_hhmm.mdb is written inside the folder chosen.
             bk.win_dir.SelectedPath = cartella
             Assert.Contains("Backup terminato", Dialoghi(Sub() bk.btn_backup.PerformClick(), Scegli(Nothing)))
-            Dim copia = Assert.Single(Directory.GetFiles(Prove, Path.GetFileName(cartella) & "\0001_*.mdb"))
-            Dim nome = copia.Substring(cartella.Length + 1)
+            Dim copia = Assert.Single(Directory.GetFiles(cartella))
+            Dim nome = Path.GetFileName(copia)
             Assert.Matches("^0001_\d{8}_\d{4}\.mdb$", nome)
             Assert.Equal(1L, Valore(copia, "SELECT COUNT(*) FROM UTENTI"))
             Assert.Equal("mario", Valore(db, "SELECT LOG_UTENTE FROM LOG WHERE LOG_DES = ?", "Backup: " & nome.Replace(".mdb", "")))
             Sql(db, "INSERT INTO UTENTI (UT_NOME) VALUES ('dopo')")
 
-            ' Restore of that file as written here: its SafeFileName keeps the folder's name, so it is refused.
+            ' Restore of that very file: restored after Yes.
             Dim testi = Dialoghi(Sub() bk.btn_ripristina.PerformClick(), Scegli(copia), si:=True)
-            Assert.Contains("File selezionato errato" & Chr(13) & "deve iniziare con: 0001", testi)
-            Assert.Equal(2L, Valore(db, "SELECT COUNT(*) FROM UTENTI"))
-
-            ' The same file in the folder, as Windows writes it: restored after Yes.
-            File.Move(copia, Path.Combine(cartella, nome))
-            testi = Dialoghi(Sub() bk.btn_ripristina.PerformClick(), Scegli(Path.Combine(cartella, nome)), si:=True)
             Assert.Contains("File da rispristinare:" & nome, testi)
             Assert.Contains("Ripristino terminato", testi)
             Assert.Equal("prima", Valore(db, "SELECT GROUP_CONCAT(UT_NOME) FROM UTENTI"))
@@ -55,9 +49,6 @@ Public Class BackupTests
             Assert.Equal(2L, Valore(db, "SELECT COUNT(*) FROM LOG WHERE LOG_UTENTE = 'mario' AND LOG_DES IN ('Compattato database', ?)", "Ripristinato db: " & cartella))
             Assert.Empty(Errori)
         Finally
-            For Each f In Directory.GetFiles(Prove, Path.GetFileName(cartella) & "*")
-                File.Delete(f)
-            Next
             Directory.Delete(cartella, True)
         End Try
     End Sub

@@ -61,7 +61,7 @@ Public Class backup
         If Trim(G_dirback) = "" Then
             path1 = Percorso & "\backup\" & Trim(AZI_C) & ".mdb"
         Else
-            path1 = G_dirback & "\" & Trim(AZI_C) & ".mdb"
+            path1 = IO.Path.Combine(G_dirback, Trim(AZI_C) & ".mdb")
         End If
 
 
