@@ -32,11 +32,32 @@ Public Class UtentiTests
         ut.btn_SALVA.PerformClick()
         Assert.Equal("admin:a1 luca:l1 mario:m2", Utenti(db))
 
-        ' amministratore loads every user. Mono's grid adds its new row to the still empty list before
-        ' Load fills it, shows no other row and fails on a change of row: choosing a user stops here.
+        ' amministratore: the grid lists every user; the user picked shows in the password boxes, the
+        ' confirmation is compared, Attivo and Amministratore are ticked in the grid, Salva writes it all.
         Dim am As New amministratore With {.AZI_Codice = "0001", .AZI_User = "admin"}
         am.Show()
-        Assert.Equal({"admin", "luca", "mario"}, am.UtentiDS.UTENTI.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("UT_NOME"))).OrderBy(Function(n) n))
+        Dim g = am.grd_utenti
+        Assert.Equal({"admin", "luca", "mario"}, g.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("UT_NOME").Value)))
+        am.ActiveControl = g
+        g.CurrentCell = g.Rows(2).Cells("UT_NOME")
+        Assert.Equal({"m2", "m2"}, {am.editUTPASSWORD.Text, am.confpass.Text})
+        am.ActiveControl = am.editUTPASSWORD
+        am.editUTPASSWORD.Text = "m3"
+        am.ActiveControl = am.confpass
+        am.confpass.Text = "m4"
+        Assert.Equal("Errore", am.lbl_image.Text)
+        am.confpass.Text = "m3"
+        Assert.Equal("Ok", am.lbl_image.Text)
+        am.ActiveControl = g
+        For Each c In {"UT_ATTIVO", "UT_AMMINISTRATORE"}
+            g.CurrentCell = g.Rows(2).Cells(c)
+            Chiama(g, "OnKeyDown", New KeyEventArgs(Keys.Space))
+            Chiama(g, "OnKeyUp", New KeyEventArgs(Keys.Space))
+            Assert.Equal(True, g.CurrentCell.EditedFormattedValue)
+        Next
+        am.btn_SALVA.PerformClick()
+        Assert.Equal("admin:a1 luca:l1 mario:m3", Utenti(db))
+        Assert.Equal("admin01 luca00 mario11", Valore(db, "SELECT GROUP_CONCAT(UT_NOME || UT_ATTIVO || UT_AMMINISTRATORE, ' ') FROM (SELECT * FROM UTENTI ORDER BY UT_NOME)"))
 
         ' ins_password: two different passwords are refused; equal ones are saved and logged.
         Dim ip As New ins_password With {.AZI_Codice = "0001", .AZI_User = "luca"}
@@ -44,10 +65,10 @@ Public Class UtentiTests
         ip.pass1.Text = "l2"
         ip.pass2.Text = "l3"
         Assert.Equal({"Password diverse"}, Dialoghi(Sub() ip.btn_salva.PerformClick()))
-        Assert.Equal("admin:a1 luca:l1 mario:m2", Utenti(db))
+        Assert.Equal("admin:a1 luca:l1 mario:m3", Utenti(db))
         ip.pass2.Text = "l2"
         Assert.Equal({"Password aggiornata"}, Dialoghi(Sub() ip.btn_salva.PerformClick()))
-        Assert.Equal("admin:a1 luca:l2 mario:m2", Utenti(db))
+        Assert.Equal("admin:a1 luca:l2 mario:m3", Utenti(db))
         Assert.Equal("luca", Valore(db, "SELECT LOG_UTENTE FROM LOG WHERE LOG_DES = 'Aggiornamento password'"))
 
         ' log_file: every LOG row, then a user's rows between two dates.

@@ -7,10 +7,13 @@ Public Class amministratore
         G_azi = AZI_Codice
         assegnadir()
         UTENTITableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + G_dir + "\GEADB.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
+        grd_utenti.AllowUserToAddRows = False
         UTENTITableAdapter.Fill(UtentiDS.UTENTI)
+        grd_utenti.AllowUserToAddRows = True
     End Sub
 
     Private Sub btn_SALVA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_SALVA.Click
+        grd_utenti.CommitEdit(DataGridViewDataErrorContexts.Commit)
         UTENTIBindingSource1.EndEdit()
         UTENTITableAdapter.Update(UtentiDS.UTENTI)
         UtentiDS.AcceptChanges()
