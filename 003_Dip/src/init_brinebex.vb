@@ -26,6 +26,7 @@ Friend Class init_brinebex
             Exit Sub
         End If
         G_azi = headers.Fields("AZCOD").Value
+        assegnadir()
         G_rag = headers.Fields("AZRAG").Value
         headers.Close()
         Armadio.Close()
@@ -222,6 +223,7 @@ Friend Class init_brinebex
                 Exit Sub
             End If
             G_azi = headers.Fields("AZCOD").Value
+            assegnadir()
             G_rag = headers.Fields("AZRAG").Value
             headers.Close()
             Armadio.Close()

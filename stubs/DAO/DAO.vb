@@ -6,7 +6,8 @@
 ' Conventions shared with the schema files: column types are Jet DDL names (TEXT(n), MEMO, BYTE,
 ' SHORT, LONG, SINGLE, DOUBLE, CURRENCY, DATETIME, YESNO; an AutoNumber is INTEGER PRIMARY KEY
 ' AUTOINCREMENT); Jet's index NAME of table T is the SQLite index "T.NAME" (the primary key is
-' "T.PrimaryKey"); dates are stored as 'yyyy-MM-dd HH:mm:ss', Yes/No as 1/0.
+' "T.PrimaryKey"); dates are stored as 'yyyy-MM-dd HH:mm:ss', Yes/No as 1/0; text columns are
+' COLLATE NOCASE, as Jet compares text without regard to case.
 Imports System.Globalization
 Imports System.IO
 Imports System.Text
@@ -385,9 +386,9 @@ Public Class TableDef
             Case DataTypeEnum.dbSingle : Return "SINGLE"
             Case DataTypeEnum.dbDouble : Return "DOUBLE"
             Case DataTypeEnum.dbDate : Return "DATETIME"
-            Case DataTypeEnum.dbMemo : Return "MEMO"
+            Case DataTypeEnum.dbMemo : Return "MEMO COLLATE NOCASE"
         End Select
-        Return "TEXT(" & If(f.Size > 0, f.Size, 255) & ")"
+        Return "TEXT(" & If(f.Size > 0, f.Size, 255) & ") COLLATE NOCASE"
     End Function
 End Class
 
