@@ -17,14 +17,30 @@ Public Class DipendentiTests
         casella.Parent.SelectNextControl(casella, True, True, True, True)
     End Sub
 
-    ''' <summary>Picks a date in a CalendarColumn cell of the tariffs grid with its date picker.</summary>
-    Private Shared Function Data(ByVal g As DataGridView, ByVal colonna As String, ByVal giorno As Date) As DataGridViewCell
+    ''' <summary>Clicks a cell of the tariffs grid (the new-row line when riga is -1), types valore in it
+    ''' (a date with the date picker) and leaves it with Enter.</summary>
+    Private Shared Function Cella(ByVal g As DataGridView, ByVal riga As Integer, ByVal colonna As String, ByVal valore As Object) As DataGridViewCell
         g.Focus()
-        g.CurrentCell = g.Rows(g.NewRowIndex).Cells(colonna)
+        g.CurrentCell = g.Rows(If(riga < 0, g.NewRowIndex, riga)).Cells(colonna)
         g.BeginEdit(True)
-        CType(g.EditingControl, CalendarEditingControl).Value = giorno
+        If TypeOf valore Is Date Then CType(g.EditingControl, CalendarEditingControl).Value = valore Else g.EditingControl.Text = valore
         g.EndEdit()
         Return g.CurrentCell
+    End Function
+
+    ''' <summary>Adds a tariff on the grid's new-row line: its start date, then its hourly cost.</summary>
+    Private Shared Sub Tariffa(ByVal g As DataGridView, ByVal giorno As Date, ByVal costo As String)
+        Cella(g, -1, "TADATAIN", giorno)
+        Cella(g, g.Rows.Cast(Of DataGridViewRow).First(Function(r) Equals(r.Cells("TADATAIN").Value, giorno)).Index, "TACOSTO", costo)
+    End Sub
+
+    ''' <summary>What the tariffs grid shows, its new-row line left out.</summary>
+    Private Shared Function Righe(ByVal g As DataGridView) As String()
+        Return g.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) Convert.ToString(r.Cells("TADATAIN").FormattedValue) & " " & Convert.ToString(r.Cells("TACOSTO").FormattedValue)).ToArray()
+    End Function
+
+    Private Shared Function Tariffe(ByVal geadb As String) As Object
+        Return Valore(geadb, "SELECT group_concat(ifnull(TA_DIP, 'NULL') || ':' || substr(TA_DATAIN, 1, 10) || ':' || TA_COSTO, ' ') FROM (SELECT * FROM TARIFFE ORDER BY TA_ID)")
     End Function
 
     ''' <summary>Answers Yes to the confirmation that azione asks.</summary>
@@ -52,37 +68,39 @@ Public Class DipendentiTests
         Dim f = Apri(dipe)
         Assert.Equal({"Archivio dipendenti vuoto"}, Dialoghi(Sub() f.btn_lisdipe.PerformClick()))
 
-        ' Two new employees: the code shown is the one saved, the counter moves on, the tariff
-        ' typed with the date picker is saved under the new code.
+        ' In one window: two new employees, with one and two tariffs typed on the new-row line; the code
+        ' shown is the one saved, the counter moves on, no empty tariff is written.
         f.btn_nuovo.PerformClick()
         Assert.Equal("1", f.editCODICE.Text)
         Scrivi(f.editNOME, "Rossi Mario")
+        Tariffa(f.grd_tar, New Date(2024, 1, 15), "10")
         f.btn_salva.PerformClick()
-        f.Close()
-        f = Apri(dipe)
         f.btn_nuovo.PerformClick()
         Assert.Equal("2", f.editCODICE.Text)
         Scrivi(f.editNOME, "Bianchi Anna")
-        Scrivi(f.editCITTA, "Milano")
-        Dim cella = Data(f.grd_tar, "TADATAIN", New Date(2024, 1, 15))
-        Assert.Equal("15/01/2024", cella.FormattedValue)
+        Tariffa(f.grd_tar, New Date(2024, 2, 1), "11")
+        Tariffa(f.grd_tar, New Date(2024, 3, 1), "12")
         f.btn_salva.PerformClick()
-        f.Close()
         Assert.Equal("1:Rossi Mario,2:Bianchi Anna", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME) FROM (SELECT * FROM DIPENDENTI ORDER BY DI_COD)"))
         Assert.Equal(3L, Valore(geadb, "SELECT NUMDIP FROM CODDIPE"))
-        Assert.Equal("2:2024-01-15 00:00:00", Valore(geadb, "SELECT group_concat(TA_DIP || ':' || TA_DATAIN) FROM TARIFFE"))
+        Assert.Equal("1:2024-01-15:10.0 2:2024-02-01:11.0 2:2024-03-01:12.0", Tariffe(geadb))
 
-        ' Browse and change.
-        f = Apri(dipe)
+        ' Browse: each employee with its own tariffs; a change and one more tariff go to the one shown.
         f.btn_load.PerformClick()
         Assert.Equal("1 di  2", f.lblNavLocation.Text)
+        Assert.Equal({"15/01/2024 10"}, Righe(f.grd_tar))
         f.btnNavNext.PerformClick()
+        Assert.Equal("2 di  2", f.lblNavLocation.Text)
         Assert.Equal("Bianchi Anna", f.editNOME.Text)
         Assert.Equal("00010002", f.lbl_codepass.Text)
-        Assert.Equal(1, f.TariffeDS.TARIFFE.Count)
+        Assert.Equal({"01/02/2024 11", "01/03/2024 12"}, Righe(f.grd_tar))
         Scrivi(f.editNOME, "Bianchi Anna Maria")
+        Scrivi(f.editCITTA, "Milano")
+        Tariffa(f.grd_tar, New Date(2024, 4, 1), "13")
         f.btn_salva.PerformClick()
-        Assert.Equal("Bianchi Anna Maria", Valore(geadb, "SELECT DI_NOME FROM DIPENDENTI WHERE DI_COD = 2"))
+        Assert.Equal({"01/02/2024 11", "01/03/2024 12", "01/04/2024 13"}, Righe(f.grd_tar))
+        Assert.Equal("1:Rossi Mario:,2:Bianchi Anna Maria:Milano", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME || ':' || ifnull(DI_CIT, '')) FROM (SELECT * FROM DIPENDENTI ORDER BY DI_COD)"))
+        Assert.Equal("1:2024-01-15:10.0 2:2024-02-01:11.0 2:2024-03-01:12.0 2:2024-04-01:13.0", Tariffe(geadb))
 
         ' Pass: the print row with the EAN13 barcode text of 00 + company + code, then the report.
         Assert.Equal({"Stampa pass - Report: st_pass.rpt"}, Dialoghi(Sub() Chiama(f, "btn_stpass_Click", f.btn_stpass, EventArgs.Empty)))
@@ -95,19 +113,40 @@ Public Class DipendentiTests
         Assert.Contains("Dati salvati in: " & file, Dialoghi(Sub() f.btn_lisdipe.PerformClick()))
         Assert.Equal({"00010001" & "Rossi Mario".PadRight(40), "00010002" & "Bianchi Anna Maria".PadRight(40)}, IO.File.ReadAllLines(file))
 
-        ' Delete the employee shown, with its tariffs.
-        Conferma(Sub() f.btn_elimina.PerformClick())
-        Assert.Equal(0L, Valore(geadb, "SELECT COUNT(*) FROM DIPENDENTI WHERE DI_COD = 2"))
-        Assert.Equal(0L, Valore(geadb, "SELECT COUNT(*) FROM TARIFFE WHERE TA_DIP = 2"))
-        f.Close()
-
-        ' F3 on the name opens Dia_dipe; the employee chosen there comes back in the window.
-        f = Apri(dipe)
+        ' F3 on the name (out of browse mode) lists both employees in Dia_dipe; the one chosen comes back.
+        f.btn_load.PerformClick()
+        Dim elenco As New List(Of String)
         Dialoghi(Sub() Chiama(f, "editNOME_KeyDown", f.editNOME, New KeyEventArgs(Keys.F3)),
-                 Sub(d) CType(d, Dia_dipe).OK_Button.PerformClick())
-        Assert.Equal("1", f.editCODICE.Text)
-        Assert.Equal("Rossi Mario", f.editNOME.Text)
-        Assert.Equal("00010001", f.lbl_codepass.Text)
+                 Sub(d)
+                     Dim dia = CType(d, Dia_dipe)
+                     elenco.AddRange(dia.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells(0).Value) & " " & Convert.ToString(r.Cells(1).Value)))
+                     dia.OK_Button.PerformClick()
+                 End Sub)
+        Assert.Equal({"1 Rossi Mario", "2 Bianchi Anna Maria"}, elenco)
+        Assert.Equal({"1", "Rossi Mario", "00010001"}, {f.editCODICE.Text, f.editNOME.Text, f.lbl_codepass.Text})
+
+        ' Delete the employee shown, with its tariffs: No deletes nothing, Yes deletes it alone.
+        f.btn_load.PerformClick()
+        f.btnNavNext.PerformClick()
+        Assert.Equal({"confermi?"}, Dialoghi(Sub() f.btn_elimina.PerformClick()))
+        Assert.Equal(2L, Valore(geadb, "SELECT COUNT(*) FROM DIPENDENTI"))
+        Assert.Equal(4L, Valore(geadb, "SELECT COUNT(*) FROM TARIFFE"))
+        Conferma(Sub() f.btn_elimina.PerformClick())
+        Assert.Equal("1:Rossi Mario:", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME || ':' || ifnull(DI_CIT, '')) FROM DIPENDENTI"))
+        Assert.Equal("1:2024-01-15:10.0", Tariffe(geadb))
+
+        ' Out of browse mode, a new employee is added and no other is changed.
+        f.btn_load.PerformClick()
+        f.btn_nuovo.PerformClick()
+        Scrivi(f.editNOME, "Verdi Luca")
+        f.btn_salva.PerformClick()
+        Assert.Equal("1:Rossi Mario,3:Verdi Luca", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME) FROM (SELECT * FROM DIPENDENTI ORDER BY DI_COD)"))
+
+        ' The window closes at the first click, and on closing tariffs without an employee are removed.
+        Sql(geadb, "INSERT INTO TARIFFE (TA_COSTO) VALUES (1)")
+        f.Close()
+        Assert.True(f.IsDisposed)
+        Assert.Equal("1:2024-01-15:10.0", Tariffe(geadb))
         Assert.Empty(Errori)
     End Sub
 End Class

@@ -67,6 +67,8 @@ Public Class dipendenti
     Private Sub PositionChanged()
 
         Me.lblNavLocation.Text = CStr(Me.DIPENDENTIBindingSource.Position + 1) & " di  " & (Me.DIPENDENTIBindingSource.Count.ToString)
+        ' No new-row line while the grid is refilled: Mono's grid would add a row of its own there.
+        grd_tar.AllowUserToAddRows = False
         TariffeDS.Clear()
         Dim l_codece As Integer
         l_codece = 0
@@ -87,6 +89,7 @@ Public Class dipendenti
             cb = G_azi & Mid(cb, Len(cb) - 3, 4)
             lbl_codepass.Text = cb
         End If
+        grd_tar.AllowUserToAddRows = True
 
 
     End Sub
@@ -265,6 +268,11 @@ Public Class dipendenti
         k = grd_tar.CurrentRow.Index
         ' Column 1 is TADIP only because of the column order given to grd_tar.Columns.AddRange.
         grd_tar.Item(1, k).Value = editCODICE.Text
+        ' The row is kept and the grid bound again, so that Mono's grid leaves its new-row state
+        ' (it would add a row at each cell left).
+        TARIFFEBindingSource.EndEdit()
+        grd_tar.DataSource = Nothing
+        grd_tar.DataSource = TARIFFEBindingSource
 
     End Sub
 
@@ -283,6 +291,8 @@ Public Class dipendenti
         ' The bindings must be added before AddNew so the edit boxes show the new blank row.
         binda_campi()
         Me.DIPENDENTIBindingSource.AddNew()
+        ' The new row is the last one: Mono's AddNew does not move to it as Windows does.
+        Me.DIPENDENTIBindingSource.MoveLast()
         Dim db1 As DAO.Database
         Dim rs01tmp As DAO.Recordset
 
@@ -314,6 +324,13 @@ Public Class dipendenti
     End Sub
 
     Private Sub btn_salva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_salva.Click
+        ' Validating the boxes writes their text into the bound row (Mono's EndEdit does not).
+        Me.ValidateChildren()
+        ' Tariff rows left without an employee code are dropped (see grd_tar_UserAddedRow).
+        Me.TARIFFEBindingSource.EndEdit()
+        For Each vuota As DataRow In TariffeDS.TARIFFE.Select("TA_DIP IS NULL")
+            vuota.Delete()
+        Next
         If G_nuodip = True Then
             Dim db1 As DAO.Database
             Dim rs01tmp As DAO.Recordset
@@ -384,10 +401,12 @@ Public Class dipendenti
 
             Me.TARIFFETableAdapter.Update(Me.TariffeDS)
             TariffeDS.AcceptChanges()
+            grd_tar.AllowUserToAddRows = False
             TariffeDS.Clear()
             ' Reloading the grid picks up values set by the database, such as TA_ID, for rows just
             ' inserted.
             TARIFFETableAdapter.FillDIPE(TariffeDS.TARIFFE, CShort(editCODICE.Text))
+            grd_tar.AllowUserToAddRows = True
             Me.DIPENDENTIBindingSource.EndEdit()
             Me.DIPENDENTITableAdapter.Update(Me.DipeDS.DIPENDENTI)
             DipeDS.AcceptChanges()
@@ -727,6 +746,13 @@ Fin:
 
     End Sub
     Private Sub LIBERA_campi()
+        ' Mono's Clear leaves each binding on its box, still reading and writing the row: stop it first.
+        For Each casella As Control In GroupBox1.Controls
+            For Each b As Binding In casella.DataBindings
+                b.DataSourceUpdateMode = DataSourceUpdateMode.Never
+                b.ControlUpdateMode = ControlUpdateMode.Never
+            Next
+        Next
         editCODICE.DataBindings.Clear()
         editNOME.DataBindings.Clear()
         editINDIRIZZO.DataBindings.Clear()
