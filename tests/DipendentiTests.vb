@@ -68,6 +68,10 @@ Public Class DipendentiTests
         Dim f = Apri(dipe)
         Assert.Equal({"Archivio dipendenti vuoto"}, Dialoghi(Sub() f.btn_lisdipe.PerformClick()))
 
+        ' No employee code yet: entering the tariffs' new-row line is refused once, and no row is left.
+        Assert.Equal({"Codice dipendente errato"}, Dialoghi(Sub() f.grd_tar.CurrentCell = f.grd_tar.Rows(f.grd_tar.NewRowIndex).Cells("TADATAIN")))
+        Assert.Equal(1, f.grd_tar.Rows.Count)
+
         ' In one window: two new employees, with one and two tariffs typed on the new-row line; the code
         ' shown is the one saved, the counter moves on, no empty tariff is written.
         f.btn_nuovo.PerformClick()

@@ -254,14 +254,18 @@ Public Class dipendenti
     End Sub
 
 
+    Private rifiuto_in_attesa As Boolean
+
     ''' <summary>
     ''' A new cost row takes the current employee code as its TA_DIP value. Rows left without one
     ''' are dropped on save or by delvuoti when the form closes.
     ''' </summary>
     Private Sub grd_tar_UserAddedRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles grd_tar.UserAddedRow
         If Not IsNumeric(editCODICE.Text) Then
-            MsgBox("Codice dipendente errato")
-            grd_tar.CancelEdit()
+            ' Mono's grid raises this again for the same row, and while the row is taken back: the
+            ' refusal is made once, when the grid is idle (rifiuta_tariffa).
+            If Not rifiuto_in_attesa Then BeginInvoke(New MethodInvoker(AddressOf rifiuta_tariffa))
+            rifiuto_in_attesa = True
             Exit Sub
         End If
         Dim k As Int32
@@ -274,6 +278,18 @@ Public Class dipendenti
         grd_tar.DataSource = Nothing
         grd_tar.DataSource = TARIFFEBindingSource
 
+    End Sub
+
+    ''' <summary>Refuses the row added without an employee code: the row still being added and the
+    ''' empty ones that Mono's grid left are taken back.</summary>
+    Private Sub rifiuta_tariffa()
+        MsgBox("Codice dipendente errato")
+        TARIFFEBindingSource.CancelEdit()
+        For Each vuota As DataRow In TariffeDS.TARIFFE.Select("TA_DIP IS NULL")
+            vuota.Delete()
+        Next
+        grd_tar.CancelEdit()
+        rifiuto_in_attesa = False
     End Sub
 
     Private Sub btn_nuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_nuovo.Click
