@@ -40,7 +40,7 @@ Public Class DipendentiTests
     End Function
 
     Private Shared Function Tariffe(ByVal geadb As String) As Object
-        Return Valore(geadb, "SELECT group_concat(ifnull(TA_DIP, 'NULL') || ':' || substr(TA_DATAIN, 1, 10) || ':' || TA_COSTO, ' ') FROM (SELECT * FROM TARIFFE ORDER BY TA_ID)")
+        Return Valore(geadb, "SELECT group_concat(ifnull(TA_DIP, 'NULL') || ':' || ifnull(substr(TA_DATAIN, 1, 10), 'NULL') || ':' || ifnull(TA_COSTO, 'NULL'), ' ') FROM (SELECT * FROM TARIFFE ORDER BY TA_ID)")
     End Function
 
     ''' <summary>Answers Yes to the confirmation that azione asks.</summary>
@@ -73,7 +73,7 @@ Public Class DipendentiTests
         Assert.Equal(1, f.grd_tar.Rows.Count)
 
         ' In one window: two new employees, with one and two tariffs typed on the new-row line; the code
-        ' shown is the one saved, the counter moves on, no empty tariff is written.
+        ' shown is the one saved, the counter moves on, no empty tariff is shown or written.
         f.btn_nuovo.PerformClick()
         Assert.Equal("1", f.editCODICE.Text)
         Scrivi(f.editNOME, "Rossi Mario")
@@ -84,6 +84,8 @@ Public Class DipendentiTests
         Scrivi(f.editNOME, "Bianchi Anna")
         Tariffa(f.grd_tar, New Date(2024, 2, 1), "11")
         Tariffa(f.grd_tar, New Date(2024, 3, 1), "12")
+        Application.DoEvents()
+        Assert.Equal({"01/02/2024 11", "01/03/2024 12"}, Righe(f.grd_tar))
         f.btn_salva.PerformClick()
         Assert.Equal("1:Rossi Mario,2:Bianchi Anna", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME) FROM (SELECT * FROM DIPENDENTI ORDER BY DI_COD)"))
         Assert.Equal(3L, Valore(geadb, "SELECT NUMDIP FROM CODDIPE"))

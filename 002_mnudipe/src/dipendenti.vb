@@ -277,7 +277,16 @@ Public Class dipendenti
         TARIFFEBindingSource.EndEdit()
         grd_tar.DataSource = Nothing
         grd_tar.DataSource = TARIFFEBindingSource
+        ' Mono's grid has also added an empty row of its own: it goes once the grid is idle.
+        BeginInvoke(New MethodInvoker(AddressOf togli_vuote))
 
+    End Sub
+
+    ''' <summary>Drops the tariff rows that have no employee code.</summary>
+    Private Sub togli_vuote()
+        For Each vuota As DataRow In TariffeDS.TARIFFE.Select("TA_DIP IS NULL")
+            vuota.Delete()
+        Next
     End Sub
 
     ''' <summary>Refuses the row added without an employee code: the row still being added and the
@@ -285,9 +294,7 @@ Public Class dipendenti
     Private Sub rifiuta_tariffa()
         MsgBox("Codice dipendente errato")
         TARIFFEBindingSource.CancelEdit()
-        For Each vuota As DataRow In TariffeDS.TARIFFE.Select("TA_DIP IS NULL")
-            vuota.Delete()
-        Next
+        togli_vuote()
         grd_tar.CancelEdit()
         rifiuto_in_attesa = False
     End Sub
@@ -344,9 +351,7 @@ Public Class dipendenti
         Me.ValidateChildren()
         ' Tariff rows left without an employee code are dropped (see grd_tar_UserAddedRow).
         Me.TARIFFEBindingSource.EndEdit()
-        For Each vuota As DataRow In TariffeDS.TARIFFE.Select("TA_DIP IS NULL")
-            vuota.Delete()
-        Next
+        togli_vuote()
         If G_nuodip = True Then
             Dim db1 As DAO.Database
             Dim rs01tmp As DAO.Recordset
