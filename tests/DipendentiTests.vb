@@ -18,20 +18,23 @@ Public Class DipendentiTests
     End Sub
 
     ''' <summary>Clicks a cell of the tariffs grid (the new-row line when riga is -1), types valore in it
-    ''' (a date with the date picker) and leaves it with Enter.</summary>
-    Private Shared Function Cella(ByVal g As DataGridView, ByVal riga As Integer, ByVal colonna As String, ByVal valore As Object) As DataGridViewCell
+    ''' (a date with the date picker) and ends the edit, unless aperta is set.</summary>
+    Private Shared Function Cella(ByVal g As DataGridView, ByVal riga As Integer, ByVal colonna As String, ByVal valore As Object, Optional ByVal aperta As Boolean = False) As DataGridViewCell
         g.Focus()
         g.CurrentCell = g.Rows(If(riga < 0, g.NewRowIndex, riga)).Cells(colonna)
         g.BeginEdit(True)
         If TypeOf valore Is Date Then CType(g.EditingControl, CalendarEditingControl).Value = valore Else g.EditingControl.Text = valore
-        g.EndEdit()
+        If Not aperta Then g.EndEdit()
         Return g.CurrentCell
     End Function
 
-    ''' <summary>Adds a tariff on the grid's new-row line: its start date, then its hourly cost.</summary>
-    Private Shared Sub Tariffa(ByVal g As DataGridView, ByVal giorno As Date, ByVal costo As String)
+    ''' <summary>Adds a tariff on the grid's new-row line: its start date, then its hourly cost, left
+    ''' with Tab when tab is set (as with Return, Mono's grid moves onto the new-row line and adds a row
+    ''' there at once), or still being typed when aperta is set.</summary>
+    Private Shared Sub Tariffa(ByVal g As DataGridView, ByVal giorno As Date, ByVal costo As String, Optional ByVal tab As Boolean = False, Optional ByVal aperta As Boolean = False)
         Cella(g, -1, "TADATAIN", giorno)
-        Cella(g, g.Rows.Cast(Of DataGridViewRow).First(Function(r) Equals(r.Cells("TADATAIN").Value, giorno)).Index, "TACOSTO", costo)
+        Cella(g, g.Rows.Cast(Of DataGridViewRow).First(Function(r) Equals(r.Cells("TADATAIN").Value, giorno)).Index, "TACOSTO", costo, aperta)
+        If tab Then g.CurrentCell = g.Rows(g.NewRowIndex).Cells("TADATAIN")
     End Sub
 
     ''' <summary>What the tariffs grid shows, its new-row line left out.</summary>
@@ -73,11 +76,12 @@ Public Class DipendentiTests
         Assert.Equal(1, f.grd_tar.Rows.Count)
 
         ' In one window: two new employees, with one and two tariffs typed on the new-row line; the code
-        ' shown is the one saved, the counter moves on, no empty tariff is shown or written.
+        ' shown is the one saved, the counter moves on, no empty tariff is shown or written (nor the row
+        ' that Mono's grid adds when Tab leaves a tariff).
         f.btn_nuovo.PerformClick()
         Assert.Equal("1", f.editCODICE.Text)
         Scrivi(f.editNOME, "Rossi Mario")
-        Tariffa(f.grd_tar, New Date(2024, 1, 15), "10")
+        Tariffa(f.grd_tar, New Date(2024, 1, 15), "10", tab:=True)
         f.btn_salva.PerformClick()
         f.btn_nuovo.PerformClick()
         Assert.Equal("2", f.editCODICE.Text)
@@ -102,7 +106,7 @@ Public Class DipendentiTests
         Assert.Equal({"01/02/2024 11", "01/03/2024 12"}, Righe(f.grd_tar))
         Scrivi(f.editNOME, "Bianchi Anna Maria")
         Scrivi(f.editCITTA, "Milano")
-        Tariffa(f.grd_tar, New Date(2024, 4, 1), "13")
+        Tariffa(f.grd_tar, New Date(2024, 4, 1), "13", tab:=True)
         f.btn_salva.PerformClick()
         Assert.Equal({"01/02/2024 11", "01/03/2024 12", "01/04/2024 13"}, Righe(f.grd_tar))
         Assert.Equal("1:Rossi Mario:,2:Bianchi Anna Maria:Milano", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME || ':' || ifnull(DI_CIT, '')) FROM (SELECT * FROM DIPENDENTI ORDER BY DI_COD)"))
@@ -141,18 +145,21 @@ Public Class DipendentiTests
         Assert.Equal("1:Rossi Mario:", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME || ':' || ifnull(DI_CIT, '')) FROM DIPENDENTI"))
         Assert.Equal("1:2024-01-15:10.0", Tariffe(geadb))
 
-        ' Out of browse mode, a new employee is added and no other is changed.
+        ' Out of browse mode, a new employee is added and no other is changed; the cost still being typed
+        ' when Salva is clicked is saved.
         f.btn_load.PerformClick()
         f.btn_nuovo.PerformClick()
         Scrivi(f.editNOME, "Verdi Luca")
+        Tariffa(f.grd_tar, New Date(2024, 5, 1), "14", aperta:=True)
         f.btn_salva.PerformClick()
         Assert.Equal("1:Rossi Mario,3:Verdi Luca", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME) FROM (SELECT * FROM DIPENDENTI ORDER BY DI_COD)"))
+        Assert.Equal("1:2024-01-15:10.0 3:2024-05-01:14.0", Tariffe(geadb))
 
         ' The window closes at the first click, and on closing tariffs without an employee are removed.
         Sql(geadb, "INSERT INTO TARIFFE (TA_COSTO) VALUES (1)")
         f.Close()
         Assert.True(f.IsDisposed)
-        Assert.Equal("1:2024-01-15:10.0", Tariffe(geadb))
+        Assert.Equal("1:2024-01-15:10.0 3:2024-05-01:14.0", Tariffe(geadb))
         Assert.Empty(Errori)
     End Sub
 End Class

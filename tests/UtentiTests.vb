@@ -4,7 +4,7 @@ Imports mnu_utenti
 Public Class UtentiTests
 
     Private Shared Function Utenti(ByVal db As String) As String
-        Return CStr(Valore(db, "SELECT GROUP_CONCAT(UT_NOME || ':' || UT_PASSWORD, ' ') FROM (SELECT * FROM UTENTI ORDER BY UT_NOME)"))
+        Return CStr(Valore(db, "SELECT GROUP_CONCAT(ifnull(UT_NOME, 'NULL') || ':' || UT_PASSWORD, ' ') FROM (SELECT * FROM UTENTI ORDER BY UT_NOME)"))
     End Function
 
     <Fact>
@@ -49,15 +49,35 @@ Public Class UtentiTests
         am.confpass.Text = "m3"
         Assert.Equal("Ok", am.lbl_image.Text)
         am.ActiveControl = g
-        For Each c In {"UT_ATTIVO", "UT_AMMINISTRATORE"}
-            g.CurrentCell = g.Rows(2).Cells(c)
-            Chiama(g, "OnKeyDown", New KeyEventArgs(Keys.Space))
-            Chiama(g, "OnKeyUp", New KeyEventArgs(Keys.Space))
-            Assert.Equal(True, g.CurrentCell.EditedFormattedValue)
-        Next
+        Dim spunta = Sub(riga As Integer, c As String)
+                         g.CurrentCell = g.Rows(riga).Cells(c)
+                         Chiama(g, "OnKeyDown", New KeyEventArgs(Keys.Space))
+                         Chiama(g, "OnKeyUp", New KeyEventArgs(Keys.Space))
+                         Assert.Equal(True, g.CurrentCell.EditedFormattedValue)
+                     End Sub
+        spunta(2, "UT_ATTIVO")
+        spunta(2, "UT_AMMINISTRATORE")
         am.btn_SALVA.PerformClick()
         Assert.Equal("admin:a1 luca:l1 mario:m3", Utenti(db))
         Assert.Equal("admin01 luca00 mario11", Valore(db, "SELECT GROUP_CONCAT(UT_NOME || UT_ATTIVO || UT_AMMINISTRATORE, ' ') FROM (SELECT * FROM UTENTI ORDER BY UT_NOME)"))
+
+        ' A new user typed on the new-row line, where Mono's grid adds rows as soon as it is entered:
+        ' Salva writes that user alone, and the grid shows no empty line.
+        g.CurrentCell = g.Rows(g.NewRowIndex).Cells("UT_NOME")
+        g.BeginEdit(True)
+        g.EditingControl.Text = "dario"
+        Dim dario = g.CurrentCell.RowIndex
+        g.EndEdit()
+        spunta(dario, "UT_ATTIVO")
+        g.CurrentCell = g.Rows(dario).Cells("UT_NOME")
+        am.ActiveControl = am.editUTPASSWORD
+        am.editUTPASSWORD.Text = "d1"
+        am.ActiveControl = am.confpass
+        am.confpass.Text = "d1"
+        am.btn_SALVA.PerformClick()
+        Assert.Equal("admin:a1 dario:d1 luca:l1 mario:m3", Utenti(db))
+        Assert.True(CBool(Valore(db, "SELECT UT_ATTIVO FROM UTENTI WHERE UT_NOME = 'dario'")))
+        Assert.Equal({"admin", "luca", "mario", "dario"}, g.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("UT_NOME").Value)))
 
         ' ins_password: two different passwords are refused; equal ones are saved and logged.
         Dim ip As New ins_password With {.AZI_Codice = "0001", .AZI_User = "luca"}
@@ -65,17 +85,17 @@ Public Class UtentiTests
         ip.pass1.Text = "l2"
         ip.pass2.Text = "l3"
         Assert.Equal({"Password diverse"}, Dialoghi(Sub() ip.btn_salva.PerformClick()))
-        Assert.Equal("admin:a1 luca:l1 mario:m3", Utenti(db))
+        Assert.Equal("admin:a1 dario:d1 luca:l1 mario:m3", Utenti(db))
         ip.pass2.Text = "l2"
         Assert.Equal({"Password aggiornata"}, Dialoghi(Sub() ip.btn_salva.PerformClick()))
-        Assert.Equal("admin:a1 luca:l2 mario:m3", Utenti(db))
+        Assert.Equal("admin:a1 dario:d1 luca:l2 mario:m3", Utenti(db))
         Assert.Equal("luca", Valore(db, "SELECT LOG_UTENTE FROM LOG WHERE LOG_DES = 'Aggiornamento password'"))
 
         ' log_file: every LOG row, then a user's rows between two dates.
         Dim lf As New log_file With {.AZI_Codice = "0001", .AZI_User = "mario", .MdiParent = dipe}
         lf.Show()
         Assert.Equal(4, lf.grd_log.RowCount)
-        Assert.Equal({"admin", "luca", "mario"}, lf.edit_UTENTE.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("UT_NOME"))).OrderBy(Function(s) s))
+        Assert.Equal({"admin", "dario", "luca", "mario"}, lf.edit_UTENTE.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("UT_NOME"))).OrderBy(Function(s) s))
 
         ' By user and dates: mario's rows of the last week.
         lf.edit_UTENTE.Text = "mario"

@@ -282,9 +282,10 @@ Public Class dipendenti
 
     End Sub
 
-    ''' <summary>Drops the tariff rows that have no employee code.</summary>
-    Private Sub togli_vuote()
-        For Each vuota As DataRow In TariffeDS.TARIFFE.Select("TA_DIP IS NULL")
+    ''' <summary>Drops the tariff rows that have no employee code; on save also those with nothing typed,
+    ''' which Mono's grid adds, with the code, as soon as its new-row line is entered.</summary>
+    Private Sub togli_vuote(Optional ByVal anche_senza_dati As Boolean = False)
+        For Each vuota As DataRow In TariffeDS.TARIFFE.Select("TA_DIP IS NULL" & If(anche_senza_dati, " OR (TA_DATAIN IS NULL AND TA_DATAFI IS NULL AND TA_COSTO IS NULL)", ""))
             vuota.Delete()
         Next
     End Sub
@@ -349,9 +350,14 @@ Public Class dipendenti
     Private Sub btn_salva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_salva.Click
         ' Validating the boxes writes their text into the bound row (Mono's EndEdit does not).
         Me.ValidateChildren()
-        ' Tariff rows left without an employee code are dropped (see grd_tar_UserAddedRow).
+        ' The cell being typed in is written too (Mono's grid does not end its edit when validated).
+        grd_tar.EndEdit()
+        ' Tariff rows left without an employee code or with nothing typed are dropped (see grd_tar_UserAddedRow).
         Me.TARIFFEBindingSource.EndEdit()
-        togli_vuote()
+        ' No new-row line meanwhile: Mono's grid would add a row there as the current one is removed.
+        grd_tar.AllowUserToAddRows = False
+        togli_vuote(True)
+        grd_tar.AllowUserToAddRows = True
         If G_nuodip = True Then
             Dim db1 As DAO.Database
             Dim rs01tmp As DAO.Recordset

@@ -15,6 +15,10 @@ Public Class amministratore
     Private Sub btn_SALVA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_SALVA.Click
         grd_utenti.CommitEdit(DataGridViewDataErrorContexts.Commit)
         UTENTIBindingSource1.EndEdit()
+        ' Rows without a name, which Mono's grid adds as soon as its new-row line is entered, are dropped.
+        For Each vuota As DataRow In UtentiDS.UTENTI.Select("UT_NOME IS NULL OR UT_NOME = ''")
+            vuota.Delete()
+        Next
         UTENTITableAdapter.Update(UtentiDS.UTENTI)
         UtentiDS.AcceptChanges()
     End Sub
