@@ -94,6 +94,7 @@ Public Class Var_conta
     ' The database file sits in the folder held by Percorso, so a Percorso of "C:\data" opens
     ' "C:\data\AZIENDE.MDB".
     wdb = DAODBEngine_definst.OpenDatabase(Percorso & "\AZIENDE.MDB")
+    Try
     wrs = wdb.OpenRecordset("AZIENDE")
     ' MoveFirst raises on an empty table, so AZIENDE must hold at least one row.
     wrs.MoveFirst()
@@ -107,6 +108,7 @@ Public Class Var_conta
     Loop
     ' The recordset is closed before wrs is reused for the next table.
     wrs.Close()
+    wrs = Nothing
 
     wrs = wdb.OpenRecordset("PERSCONTA")
     ' As above, PERSCONTA must not be empty or MoveFirst raises.
@@ -384,9 +386,11 @@ Public Class Var_conta
       End If
       wrs.MoveNext()
     Loop
-    ' The recordset is closed before the database it belongs to.
-    wrs.Close()
-    wdb.Close()
+    Finally
+      ' The recordset is closed before the database it belongs to.
+      If wrs IsNot Nothing Then wrs.Close()
+      wdb.Close()
+    End Try
   End Sub
 
 End Class
