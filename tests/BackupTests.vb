@@ -21,7 +21,6 @@ Public Class BackupTests
         Dim bk As New backup With {.AZI_Codice = "0001", .AZI_User = "mario", .MdiParent = dipe}
         bk.Show()
         Assert.Equal("0001", bk.lbl_codazi.Text)
-        ' A short folder: the restore writes its path into LOG_DES, Text(50).
         Dim cartella = Path.Combine(Prove, "bk" & Guid.NewGuid().ToString("N").Substring(0, 6))
         Directory.CreateDirectory(cartella)
         Try
@@ -40,13 +39,20 @@ Public Class BackupTests
             Assert.Contains("File da rispristinare:" & nome, testi)
             Assert.Contains("Ripristino terminato", testi)
             Assert.Equal("prima", Valore(db, "SELECT GROUP_CONCAT(UT_NOME) FROM UTENTI"))
-            Assert.Equal(1L, Valore(db, "SELECT COUNT(*) FROM LOG WHERE LOG_DES = ?", "Ripristinato db: " & cartella))
+            Assert.Equal(1L, Valore(db, "SELECT COUNT(*) FROM LOG WHERE LOG_DES = ?", "Ripristinato db: " & nome))
+            ' A damaged file: the error, and the live database kept.
+            Dim guasto = Path.Combine(cartella, "0001_guasto.mdb")
+            File.WriteAllText(guasto, "non un database")
+            Assert.Contains(Dialoghi(Sub() bk.btn_ripristina.PerformClick(), Scegli(guasto), si:=True), Function(t) t.StartsWith("Errore: "))
+            Assert.Equal("prima", Valore(db, "SELECT GROUP_CONCAT(UT_NOME) FROM UTENTI"))
 
-            ' Compact: the file is rewritten in place and the temporary copy removed.
+            ' Compact: the file is rewritten in place and the temporary copy removed, also one left
+            ' by an earlier run.
+            File.WriteAllText("c:\brinebex.net\arc\backup\compatta.mdb", "")
             Assert.Contains("Database compattato", Dialoghi(Sub() bk.btn_compatta.PerformClick()))
             Assert.False(File.Exists("c:\brinebex.net\arc\backup\compatta.mdb"))
             Assert.Equal("prima", Valore(db, "SELECT GROUP_CONCAT(UT_NOME) FROM UTENTI"))
-            Assert.Equal(2L, Valore(db, "SELECT COUNT(*) FROM LOG WHERE LOG_UTENTE = 'mario' AND LOG_DES IN ('Compattato database', ?)", "Ripristinato db: " & cartella))
+            Assert.Equal(2L, Valore(db, "SELECT COUNT(*) FROM LOG WHERE LOG_UTENTE = 'mario' AND LOG_DES IN ('Compattato database', ?)", "Ripristinato db: " & nome))
             Assert.Empty(Errori)
         Finally
             Directory.Delete(cartella, True)

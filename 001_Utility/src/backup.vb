@@ -134,13 +134,17 @@ Public Class backup
 
         Try
 
-            ' The live file is deleted first because CompactDatabase will not write over an
-            ' existing file.
-            Kill(G_dir & "\GEADB.MDB")
+            ' CompactDatabase will not write over an existing file, so the backup is first
+            ' compacted into a temporary file and the live file is replaced only after that.
+            Dim pathTmp As String = G_dir & "\GEADB.TMP"
+            If Dir(pathTmp) <> "" Then Kill(pathTmp)
 
             Dim Engine As New DAO.DBEngine
 
-            Engine.CompactDatabase(path_, path1, , , ";pwd=YOUR_DB_PASSWORD")
+            Engine.CompactDatabase(path_, pathTmp, , , ";pwd=YOUR_DB_PASSWORD")
+
+            Kill(G_dir & "\GEADB.MDB")
+            Rename(pathTmp, path1)
 
             MessageBox.Show("Ripristino terminato")
 
@@ -163,7 +167,7 @@ Public Class backup
         rs.Fields("LOG_UTENTE").Value = AZI_User
         rs.Fields("LOG_DATA").Value = FormatDateTime(Date.Today, DateFormat.ShortDate)
         rs.Fields("LOG_ORA").Value = FormatDateTime(TimeOfDay, DateFormat.ShortTime)
-        rs.Fields("LOG_DES").Value = "Ripristinato db: " & G_dirback
+        rs.Fields("LOG_DES").Value = "Ripristinato db: " & win_open.SafeFileName
         rs.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
         rs.Close()
@@ -185,13 +189,17 @@ Public Class backup
 
         Try
             Dim Engine As New DAO.DBEngine
-            ' Compacting takes two passes: first into compatta.mdb, then back to the original path
-            ' after that path is deleted. The temporary file is then removed.
+            ' Compacting takes two passes: first into compatta.mdb, then into a new file beside
+            ' the original, which replaces it. The temporary file is then removed.
+            Dim pathTmp As String = G_dir & "\GEADB.TMP"
+            If Dir(path1) <> "" AndAlso Dir(path_) <> "" Then Kill(path1)
+            If Dir(pathTmp) <> "" Then Kill(pathTmp)
             Engine.CompactDatabase(path_, path1, , , ";pwd=YOUR_DB_PASSWORD")
 
-            Kill(G_dir & "\GEADB.MDB")
+            Engine.CompactDatabase(path1, pathTmp, , , ";pwd=YOUR_DB_PASSWORD")
 
-            Engine.CompactDatabase(path1, path_, , , ";pwd=YOUR_DB_PASSWORD")
+            Kill(G_dir & "\GEADB.MDB")
+            Rename(pathTmp, path_)
 
             Kill(path1)
 
