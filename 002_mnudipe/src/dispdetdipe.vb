@@ -71,6 +71,7 @@ Public Class dispdetdipe
         ' Seek needs a table-type recordset with an index, so the index is set once before the
         ' loop.
         d27.Index = "PrimaryKey"
+        Try
         For n_indy = 0 To prev_der
             Try
                 ' The first four characters of PL_ID are the employee code. An unreadable code
@@ -143,9 +144,10 @@ Public Class dispdetdipe
             End If
 
         Next
-
+        Finally
         d27.Close()
         d26.Close()
+        End Try
 
     End Sub
     ''' <summary>
@@ -199,7 +201,7 @@ Public Class dispdetdipe
         ore = Mid(oredip, 7, 2)
         minuti = Mid(oredip, 9, 2)
         If ore = 0 And minuti = 0 Then
-            dat1 = New Date(anno, mese, giorno, 23, 23, 59)
+            dat1 = New Date(anno, mese, giorno, 23, 59, 59)
         Else
             dat1 = New Date(anno, mese, giorno, ore, minuti, 0)
         End If
@@ -256,7 +258,7 @@ Public Class dispdetdipe
         End If
 
         If USC_STRAORD = "00:00" Then
-            G_stra1 = New Date(anno, mese, giorno, Mid(USC_STRAORD, 1, 2), Mid(USC_STRAORD, 4, 2), 0)
+            G_stra1 = New Date(anno, mese, giorno, 23, 59, 59)
         Else
             G_stra1 = New Date(anno, mese, giorno, Mid(USC_STRAORD, 1, 2), Mid(USC_STRAORD, 4, 2), 0)
         End If
