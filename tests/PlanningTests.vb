@@ -65,6 +65,21 @@ Public Class PlanningTests
         Assert.Equal({"Stampa plan mensile - Report: plandipe.rpt"}, Dialoghi(Sub() p.btn_stampa.PerformClick()))
         Assert.Equal("Rossi Mario:P,Bianchi Luca:P", Valore(STAMPE, "SELECT group_concat(ST_DIPE || ':' || ifnull(ST_02, '') || ifnull(ST_05, '')) FROM ST_PLANDIPE"))
         Assert.Equal("Mese di Marzo", Valore(STAMPE, "SELECT RIGA01 FROM STTEMP"))
+
+        ' An empty file imports nothing; an entry stamped at midnight counts from the end of its day.
+        File.WriteAllText(Path.Combine(cartella, "0001.txt"), "")
+        Dialoghi(Sub() p.btn_import.PerformClick(), Sub(f) ScegliFile(p.Apri, Path.Combine(cartella, "0001.txt")))
+        Sql(geadb, "INSERT INTO PLAN (PL_ID, PL_BOOK1, PL_STATO1, PL_BOOK2, PL_STATO2) VALUES ('00022603060000', '2603060000', 'E', '2603070800', 'U')")
+        Assert.Equal(3L, Valore(geadb, "SELECT COUNT(*) FROM PLAN"))
+        p.btn_agg.PerformClick()
+        p.grd_plan.CurrentCell = p.grd_plan.Item(6, 1)
+        Dialoghi(Sub() Chiama(p, "grd_plan_DoubleClick", p.grd_plan, EventArgs.Empty),
+                 Sub(f)
+                     Dim g = CType(f, dispdetdipe).grd_plan
+                     visto = {CStr(g.RowCount), g.Item("ENTRATA", 1).Value, g.Item("ORE", 1).Value}
+                     f.Close()
+                 End Sub)
+        Assert.Equal({"2", "06/03/26   00:00", "Ore 8 Min. 0"}, visto)
         Assert.Empty(Errori)
     End Sub
 End Class

@@ -264,7 +264,7 @@ Public Class planning0
         data1 = CDate(dt_start.Text)
 
         For nr = 0 To totr - 1
-            For nc = 0 To totcol - 1
+            For nc = 1 To totcol - 1
 
                 '....operazione di salvataggio
                 If Trim(grd_plan.Item(nc, nr).Value) <> "" Then
@@ -290,7 +290,7 @@ Public Class planning0
                         PlanDS.AcceptChanges()
                     Else
                         ' An empty PL_BOOK1 is taken as 0.
-                        If IsDBNull(editPL_BOOK1.Text) = True Or editPL_BOOK1.Text Is Nothing Then
+                        If Trim(editPL_BOOK1.Text) = "" Then
                             stato = 0
                         Else
                             stato = CInt(editPL_BOOK1.Text)
@@ -582,7 +582,7 @@ Public Class planning0
         ' File number 1 stays open until FileClose(1) after the loop.
         FileOpen(1, nomefile, OpenMode.Input)
 
-        Do
+        Do Until EOF(1)
             stra = LineInput(1)
 
 
