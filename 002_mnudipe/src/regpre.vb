@@ -109,9 +109,18 @@ Partial Public Class regpre
         Dim rs1 As DAO.Recordset
         ' fl_cod goes into the SQL as a number, so leading zeros are dropped ("0012" becomes 12).
         ' CInt throws on a non-numeric code.
-        rs1 = ggA1.OpenRecordset("SELECT ALL * FROM DIPENDENTI WHERE DI_COD =" + CStr(CInt(fl_cod)))
+        Try
+            rs1 = ggA1.OpenRecordset("SELECT ALL * FROM DIPENDENTI WHERE DI_COD =" + CStr(CInt(fl_cod)))
+        Catch ex As Exception
+            MsgBox("Codice errato")
+            ggA1.Close()
+            Exit Sub
+        End Try
         If rs1.NoMatch Or rs1.EOF Then
             lbl_nome.Text = "Codice inesistente"
+            rs1.Close()
+            ggA1.Close()
+            Exit Sub
         Else
             lbl_nome.Text = rs1.Fields("DI_NOME").Value
         End If
@@ -291,9 +300,18 @@ Partial Public Class regpre
             Exit Sub
         End Try
         Dim rs1 As DAO.Recordset
-        rs1 = ggA1.OpenRecordset("SELECT ALL * FROM DIPENDENTI WHERE DI_COD =" + CStr(CInt(fl_cod)))
+        Try
+            rs1 = ggA1.OpenRecordset("SELECT ALL * FROM DIPENDENTI WHERE DI_COD =" + CStr(CInt(fl_cod)))
+        Catch ex As Exception
+            MsgBox("Codice errato")
+            ggA1.Close()
+            Exit Sub
+        End Try
         If rs1.NoMatch Or rs1.EOF Then
             lbl_nome.Text = "Codice inesistente"
+            rs1.Close()
+            ggA1.Close()
+            Exit Sub
         Else
             lbl_nome.Text = rs1.Fields("DI_NOME").Value
         End If
@@ -469,6 +487,7 @@ Partial Public Class regpre
         Dim rline As String
         FileOpen(1, fileI, OpenMode.Input)
         rline = ""
+        Try
 
         ' The body runs before the EOF test, so the first line is read even before EOF is checked.
         Do
@@ -482,6 +501,7 @@ Partial Public Class regpre
                 idip = CInt(Mid(rline, 5, 4))
             Catch ex As Exception
                 MsgBox(">>> " & Err.Description)
+                Continue Do
             End Try
 
             Dim nome As String
@@ -503,10 +523,13 @@ Partial Public Class regpre
                 rs1.Update(1, False)
             End If
         Loop While EOF(1) = False
-
-        FileClose(1)
-        rs1.Close()
-        ggA1.Close()
+        Catch ex As Exception
+            MsgBox(">>> " & Err.Description)
+        Finally
+            FileClose(1)
+            rs1.Close()
+            ggA1.Close()
+        End Try
 
     End Sub
     Private Sub btn_esporta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_esporta.Click
@@ -608,6 +631,9 @@ Partial Public Class regpre
                             Catch ex As Exception
                                 MsgBox(">>> " & Err.Description)
                             End Try
+                        Else
+                            rs1.Close()
+                            ggA1.Close()
                         End If
                     Else
                         Try
