@@ -72,6 +72,7 @@ Public Class tb_ore
         Dim rs_tb_ore As Recordset
 
         rs_tb_ore = db_brinebex.OpenRecordset("TB_ORARI")
+        Try
         ' Still empty, so a new row is added from the text the user typed.
         If rs_tb_ore.NoMatch Or rs_tb_ore.EOF Then
             rs_tb_ore.AddNew()
@@ -107,9 +108,11 @@ Public Class tb_ore
         End If
 
 
+        Finally
         rs_tb_ore.Close()
 
         db_brinebex.Close()
+        End Try
 
 
     End Sub
