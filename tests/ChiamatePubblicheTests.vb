@@ -42,6 +42,10 @@ Public Class ChiamatePubblicheTests
         CreaEleIva()
         CreaFornitori()
         Assert.Equal(fatto, File.ReadAllBytes(db))
+        ' CreaFatture (year 26) makes the size/colour table too.
+        G_ann = "26"
+        CreaFatture()
+        Assert.Equal(1L, Valore("c:\brinebex.net\arc000126\geadb.mdb", "SELECT COUNT(*) FROM sqlite_master WHERE name = 'TAGCOL'"))
         aperto.Close()
 
         ' The typed table adapters, on the files of company 0001.

@@ -87,6 +87,7 @@ Public Module Module2
         ctrlB.Update(1, False)
 
         ctrlB.Close()
+        xDB1.Close()
 
 
     End Sub
@@ -659,6 +660,7 @@ Public Module Module2
             MyDef.Fields("FTCOL").AllowZeroLength = True
             Fld = MyDef.CreateField("FTQTA", DAO.DataTypeEnum.dbDouble)
             MyDef.Fields.Append(Fld)
+            MyDb1.TableDefs.Append(MyDef)
 
             MyDb1.Close()
 
@@ -927,6 +929,7 @@ Public Module Module2
             MyDef.Fields("MTCOL").AllowZeroLength = True
             Fld = MyDef.CreateField("MTQTA", DAO.DataTypeEnum.dbDouble)
             MyDef.Fields.Append(Fld)
+            MyDb1.TableDefs.Append(MyDef)
 
             MyDb1.Close()
 
@@ -1250,9 +1253,10 @@ Public Module Module2
         ctrlB.Fields("TBDESMOV").Value = "ORDINE A FORNI."
         ctrlB.Update(1, False)
 
-        ' Only the recordset is closed here, and each seeded row was written by its own Update
-        ' call.
+        ' The recordset and then the database are closed here, and each seeded row was written
+        ' by its own Update call.
         ctrlB.Close()
+        xDB1.Close()
     End Sub
 
 End Module
