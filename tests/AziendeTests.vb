@@ -6,6 +6,13 @@ Public Class AziendeTests
     <Fact>
     Public Sub AnagraficaAziendaSfogliaAggiungeCambiaElimina()
         Nuovo()
+        ' The first company: with AZIENDE empty, Nuovo gives the code 0001.
+        assegnadir()
+        Dim prima As New aziende2()
+        prima.Show()
+        prima.btn_nuovo.PerformClick()
+        Assert.Equal("0001", prima.editAZCOD.Text)
+        prima.Close()
         Azienda("0002", "Beta spa")
         Azienda("0001", "Alfa srl")
         AZI_User = "mario"
@@ -47,6 +54,9 @@ Public Class AziendeTests
         azi.btnDelete.PerformClick()
         azi.btn_salva.PerformClick()
         Assert.Equal(2L, Valore(AZIENDE, "SELECT COUNT(*) FROM AZIENDE"))
+        ' Nuovo while viewing ends the view and starts the next code.
+        azi.btn_nuovo.PerformClick()
+        Assert.Equal({"0003", "Visualizza"}, {azi.editAZCOD.Text, azi.btnLoad.Text})
         Assert.Empty(Errori)
     End Sub
 End Class

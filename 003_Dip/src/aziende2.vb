@@ -344,6 +344,10 @@ Public Class aziende2
             Dim i As Integer
             ' creacod must return a numeric string, because CInt throws on an empty or non-numeric
             ' code.
+            If G_azivis = True Then
+                libera_campi()
+                btnLoad.Text = "Visualizza"
+            End If
             s = creacod()
             i = CInt(s)
             i = i + 1
@@ -378,6 +382,7 @@ Public Class aziende2
         Me.AZIENDEBindingSource.Sort = "AZCOD"
         Me.AZIENDEBindingSource.MoveLast()
         Dim cod As String = editAZCOD.Text
+        If Me.AZIENDEBindingSource.Count = 0 Then cod = "0"
         ' Clearing the rows and the temporary binding is required. binda_campi adds a "Text"
         ' binding to editAZCOD again, and a second binding on the same property throws.
         Me.AziendeDS.Clear()
