@@ -6,7 +6,7 @@ Public Class AccessoTests
     Public Sub LUtenteGiustoEntraGliAltriNo()
         Nuovo()
         Dim beta = Azienda("0002", "Beta spa")
-        Sql(beta, "INSERT INTO UTENTI (UT_NOME, UT_PASSWORD, UT_ATTIVO) VALUES ('luca', 'tre', 0)")
+        Sql(beta, "INSERT INTO UTENTI (UT_NOME, UT_PASSWORD, UT_ATTIVO) VALUES ('gino', NULL, 0), ('luca', 'tre', 0)")
         Dim gea = Azienda("0001", "Alfa srl")
         Sql(gea, "INSERT INTO UTENTI (UT_NOME, UT_PASSWORD, UT_ATTIVO) VALUES ('anna', 'uno', 0), ('mario', 'segreta', 0), ('luca', 'tre', 0)")
         DIPE.DefInstance = Nothing
@@ -46,7 +46,8 @@ Public Class AccessoTests
         DIPE.DefInstance = Nothing
         Assert.True(principale.Visible)
         Assert.Equal("Ge.A.Net - Azienda: Alfa srl", principale.Text)
-        ' Beta's user, by Enter, gets into Beta: marked active in Beta's file, not in Alfa's.
+        ' Beta's user, by Enter, past a user with no password, gets into Beta: marked active in Beta's
+        ' file, not in Alfa's.
         scrivi("beta spa")
         login.editUSERNAME.Text = "luca"
         login.password.Text = "tre"

@@ -45,7 +45,7 @@ Friend Class init_brinebex
             Catch ex As Exception
                 Attivo = False
             End Try
-            If Trim(editUSERNAME.Text) = Trim(headers.Fields("UT_NOME").Value) And Trim(password.Text) = Trim(headers.Fields("UT_PASSWORD").Value) Then
+            If Trim(editUSERNAME.Text) = Trim(headers.Fields("UT_NOME").Value & "") And Trim(password.Text) = Trim(headers.Fields("UT_PASSWORD").Value & "") Then
 
                 If Attivo = True Then
                     Attivo = False
@@ -56,6 +56,7 @@ Friend Class init_brinebex
                     headers.Fields("UT_ATTIVO").Value = True
                     headers.Update()
                     headers.Close()
+                    Armadio.Close()
                     AZI_User = editUSERNAME.Text
                     init_brinebex.DefInstance.Visible = False
                     DIPE.DefInstance.Visible = True
@@ -242,7 +243,7 @@ Friend Class init_brinebex
                 Catch ex As Exception
                     Attivo = False
                 End Try
-                If Trim(editUSERNAME.Text) = Trim(headers.Fields("UT_NOME").Value) And Trim(password.Text) = Trim(headers.Fields("UT_PASSWORD").Value) Then
+                If Trim(editUSERNAME.Text) = Trim(headers.Fields("UT_NOME").Value & "") And Trim(password.Text) = Trim(headers.Fields("UT_PASSWORD").Value & "") Then
 
                     If Attivo = True Then
                         Attivo = False
@@ -253,6 +254,7 @@ Friend Class init_brinebex
                         headers.Fields("UT_ATTIVO").Value = True
                         headers.Update()
                         headers.Close()
+                        Armadio.Close()
                         AZI_User = editUSERNAME.Text
                         init_brinebex.DefInstance.Visible = False
                         DIPE.DefInstance.Visible = True
