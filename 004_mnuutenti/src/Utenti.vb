@@ -12,6 +12,7 @@ Public Class utenti
     End Sub
 
     Private Sub btn_SALVA_Click(sender As Object, e As System.EventArgs) Handles btn_SALVA.Click
+        If editUTPASSWORD.Text <> confpass.Text Then Exit Sub
         UTENTIBindingSource1.EndEdit()
         UTENTITableAdapter.Update(UtentiDS.UTENTI)
         UtentiDS.AcceptChanges()
