@@ -27,20 +27,23 @@ Public Class UtentiTests
         ut.editUTPASSWORD.Text = "m2"
         Assert.Equal("Errore", ut.lbl_image.Text)
         ut.ActiveControl = ut.confpass
+        ut.confpass.Text = "m9"
+        ut.btn_SALVA.PerformClick()
+        Assert.Equal("admin:a1 luca:l1 mario:m1", Utenti(db))
         ut.confpass.Text = "m2"
         Assert.Equal("Ok", ut.lbl_image.Text)
         ut.btn_SALVA.PerformClick()
         Assert.Equal("admin:a1 luca:l1 mario:m2", Utenti(db))
 
-        ' amministratore: the grid lists every user; the user picked shows in the password boxes, the
-        ' confirmation is compared, Attivo and Amministratore are ticked in the grid, Salva writes it all.
+        ' amministratore: the grid lists every user; the user picked shows in the password box, the
+        ' confirmation typed is compared, Attivo and Amministratore are ticked in the grid, Salva writes it all.
         Dim am As New amministratore With {.AZI_Codice = "0001", .AZI_User = "admin"}
         am.Show()
         Dim g = am.grd_utenti
         Assert.Equal({"admin", "luca", "mario"}, g.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("UT_NOME").Value)))
         am.ActiveControl = g
         g.CurrentCell = g.Rows(2).Cells("UT_NOME")
-        Assert.Equal({"m2", "m2"}, {am.editUTPASSWORD.Text, am.confpass.Text})
+        Assert.Equal({"m2", ""}, {am.editUTPASSWORD.Text, am.confpass.Text})
         am.ActiveControl = am.editUTPASSWORD
         am.editUTPASSWORD.Text = "m3"
         am.ActiveControl = am.confpass

@@ -206,7 +206,6 @@ Partial Class amministratore
         '
         Me.confpass.BackColor = System.Drawing.Color.Gainsboro
         Me.confpass.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.confpass.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.UTENTIBindingSource1, "UT_PASSWORD", True))
         Me.confpass.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.confpass.Location = New System.Drawing.Point(15, 95)
         Me.confpass.MaxLength = 20
