@@ -46,6 +46,13 @@ Public Class TabelleTests
         pre2.Show()
         Application.DoEvents()
         Assert.Equal("26", pre2.numdip.Text)
+        ' A counter that sorts before DIP is left as it is; an emptied box is not saved on closing.
+        Sql(db, "INSERT INTO CODDIPE (KEY01, NUMDIP) VALUES ('ART', 7)")
+        pre2.numdip.Text = "30"
+        pre2.btn_salva.PerformClick()
+        pre2.numdip.Text = ""
+        pre2.Close()
+        Assert.Equal("ART:7,DIP:30", Valore(db, "SELECT group_concat(KEY01 || ':' || NUMDIP) FROM (SELECT * FROM CODDIPE ORDER BY KEY01)"))
         Assert.Empty(Errori)
     End Sub
 End Class

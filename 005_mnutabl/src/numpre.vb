@@ -65,7 +65,6 @@ Partial Public Class numpre
             rs.Update()
             numdip.Text = 1
         Else
-            rs.MoveFirst()
             rs.Edit()
             numdip.Text = rs.Fields("NUMDIP").Value
         End If
@@ -76,10 +75,14 @@ Partial Public Class numpre
     End Sub
 
     ''' <summary>
-    ''' Saves the same way as btn_salva, so the value is stored on close even without pressing Save.
+    ''' Saves the same way as btn_salva, so a numeric value is stored on close even without pressing Save.
     ''' </summary>
     Private Sub numpre_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Dim db As DAO.Database, rs As DAO.Recordset
+        If Not IsNumeric(numdip.Text) Then
+            numpre.DefInstance.Visible = False
+            Exit Sub
+        End If
         db = DAODBEngine_definst.OpenDatabase(G_dir & "\GEADB.MDB", False, False, ";PWD=YOUR_DB_PASSWORD")
         rs = db.OpenRecordset("CODDIPE")
         rs.Index = "IND01"
@@ -93,7 +96,6 @@ Partial Public Class numpre
             rs.Fields("KEY01").Value = "DIP"
             rs.Update()
         Else
-            rs.MoveFirst()
             rs.Edit()
             rs.Fields("NUMDIP").Value = numdip.Text
             rs.Update()
@@ -119,25 +121,27 @@ Partial Public Class numpre
     End Sub
 
     Private Sub btn_salva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_salva.Click
-        Dim db As DAO.Database, rs As DAO.Recordset
+        Dim db As DAO.Database, rs As DAO.Recordset = Nothing
         db = DAODBEngine_definst.OpenDatabase(G_dir & "\GEADB.MDB", False, False, ";PWD=YOUR_DB_PASSWORD")
-        rs = db.OpenRecordset("CODDIPE")
-        rs.Index = "IND01"
-        rs.Seek("=", "DIP")
+        Try
+            rs = db.OpenRecordset("CODDIPE")
+            rs.Index = "IND01"
+            rs.Seek("=", "DIP")
 
-        If (rs.NoMatch = True) Or (rs.EOF = True) Then
-            rs.AddNew()
-            rs.Fields("NUMDIP").Value = numdip.Text
-            rs.Fields("KEY01").Value = "DIP"
-            rs.Update()
-        Else
-            rs.MoveFirst()
-            rs.Edit()
-            rs.Fields("NUMDIP").Value = numdip.Text
-            rs.Update()
-        End If
-        rs.Close()
-        db.Close()
+            If (rs.NoMatch = True) Or (rs.EOF = True) Then
+                rs.AddNew()
+                rs.Fields("NUMDIP").Value = numdip.Text
+                rs.Fields("KEY01").Value = "DIP"
+                rs.Update()
+            Else
+                rs.Edit()
+                rs.Fields("NUMDIP").Value = numdip.Text
+                rs.Update()
+            End If
+        Finally
+            If rs IsNot Nothing Then rs.Close()
+            db.Close()
+        End Try
     End Sub
 
     Private Sub btn_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_help.Click
