@@ -45,6 +45,11 @@ Public Class PresenzeTests
         r.btn_salva.PerformClick()
         Assert.Equal("Registrazione già effettuta", r.lbl_nome.Text)
         Assert.Equal("00012603160800|O|2603160800|E|510|2603161630|U|Via Roma 1", Valore(geadb, "SELECT group_concat(PL_ID || '|' || PL_ID1 || '|' || PL_BOOK1 || '|' || PL_STATO1 || '|' || PL_ID2 || '|' || PL_BOOK2 || '|' || PL_STATO2 || '|' || PL_LUOGO) FROM PLAN"))
+        ' An empty code is refused, and a code with no employee writes nothing.
+        Assert.Equal({"Codice errato"}, Dialoghi(Sub() r.btn_salva.PerformClick()))
+        r.editCODE.Text = "00010009"
+        r.btn_salva.PerformClick()
+        Assert.Equal(1L, Valore(geadb, "SELECT COUNT(*) FROM PLAN"))
 
         ' Import of the employees list that dipendenti exports (<company>.txt: company, number, name).
         Dim cartella = Path.Combine(Prove, "pres-" & Guid.NewGuid().ToString("N"))
@@ -53,6 +58,10 @@ Public Class PresenzeTests
         File.WriteAllLines(Path.Combine(cartella, "0001.txt"), {"00010001" & "Rossi Mario Giuseppe".PadRight(40), "00010002" & "Bianchi Luca".PadRight(40)})
         Dialoghi(Sub() r.btn_importa.PerformClick(), Sub(f) ScegliFile(r.Apri, Path.Combine(cartella, "0001.txt")))
         Assert.Equal("1:Rossi Mario Giuseppe,2:Bianchi Luca", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME) FROM (SELECT * FROM DIPENDENTI ORDER BY DI_COD)"))
+        ' A blank line is reported and skipped.
+        File.WriteAllLines(Path.Combine(cartella, "0001.txt"), {"00010002" & "Bianchi Luca Maria", "", "00010003" & "Verdi Paolo"})
+        Assert.Single(Dialoghi(Sub() r.btn_importa.PerformClick(), Sub(f) ScegliFile(r.Apri, Path.Combine(cartella, "0001.txt"))), Function(t) t.StartsWith(">>> "))
+        Assert.Equal("1:Rossi Mario Giuseppe,2:Bianchi Luca Maria,3:Verdi Paolo", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME) FROM (SELECT * FROM DIPENDENTI ORDER BY DI_COD)"))
         ' A file named after a company that has no folder is refused with the database's message.
         File.WriteAllText(Path.Combine(cartella, "9999.txt"), "00019999Nessuno")
         Assert.Contains(">>> Could not find file 'c:\brinebex.net\arc\9999\GEADB.MDB'.",
@@ -99,7 +108,7 @@ Public Class PresenzeTests
         Dim cartella = Path.Combine(Prove, "ril-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(cartella)
         r.Apri.InitialDirectory = cartella
-        File.WriteAllLines(Path.Combine(cartella, "0002.txt"), {"00020007" & "Verdi Anna Maria".PadRight(40), "00020008" & "Neri Paolo".PadRight(40)})
+        File.WriteAllLines(Path.Combine(cartella, "0002.txt"), {"00020007" & "Verdi Anna Maria".PadRight(40), "", "00020008" & "Neri Paolo".PadRight(40)})
         Dialoghi(Sub() Chiama(r, "btn_importa_Click", r.btn_importa, EventArgs.Empty), Sub(f) ScegliFile(r.Apri, Path.Combine(cartella, "0002.txt")))
         Assert.Equal("7:Verdi Anna Maria,8:Neri Paolo", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME) FROM (SELECT * FROM DIPENDENTI ORDER BY DI_COD)"))
         Assert.Empty(Errori)

@@ -300,9 +300,18 @@ Public Class rileva
 
         ' DI_COD is compared as a number, so the four code characters must be digits; CInt raises
         ' on anything else.
-        Rec1 = db.OpenRecordset("SELECT ALL * FROM DIPENDENTI WHERE DI_COD =" & CInt(dipe_AZICODE), , , )
+        Try
+            Rec1 = db.OpenRecordset("SELECT ALL * FROM DIPENDENTI WHERE DI_COD =" & CInt(dipe_AZICODE), , , )
+        Catch ex As Exception
+            MsgBox("Codice errato")
+            db.Close()
+            Exit Sub
+        End Try
         If Rec1.NoMatch Or Rec1.EOF Then
             lbl_nome.Text = "Codice inesistente"
+            Rec1.Close()
+            db.Close()
+            Exit Sub
         Else
             lbl_nome.Text = Rec1.Fields("DI_NOME").Value
         End If
@@ -471,7 +480,8 @@ Public Class rileva
         FileOpen(1, fileinput, OpenMode.Input)
 
         rec_input = ""
-        Do
+        Try
+        Do Until EOF(1)
             Try
                 rec_input = LineInput(1)
             Catch ex As Exception
@@ -484,6 +494,7 @@ Public Class rileva
                 dipen1 = Mid(rec_input, 5, 4)
             Catch ex As Exception
                 MsgBox(">>> " & Err.Description)
+                Continue Do
             End Try
             codice = Trim(Mid(rec_input, 9, 40))
 
@@ -502,15 +513,16 @@ Public Class rileva
             End If
 
 
-            ' EOF is tested after a line has been processed, so the loop always reads at least
-            ' once.
+            ' EOF is also tested after a line has been processed, so the last line is still stored.
             If EOF(1) Then Exit Do
         Loop
-
-        FileClose(1)
-
-        Rec1.Close()
-        db.Close()
+        Catch ex As Exception
+            MsgBox(">>> " & Err.Description)
+        Finally
+            FileClose(1)
+            Rec1.Close()
+            db.Close()
+        End Try
 
 
     End Sub
@@ -619,6 +631,9 @@ Public Class rileva
                             Catch ex As Exception
                                 MsgBox(">>> " & Err.Description)
                             End Try
+                        Else
+                            Rec1.Close()
+                            db.Close()
                         End If
                     Else
 
