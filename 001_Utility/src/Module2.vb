@@ -46,45 +46,45 @@ Public Module Module2
         ctrlB.Fields("ELDES").Value = "ACQUISTO"
         ' 1 is a regular update. False means the write is not forced over changes made by another
         ' user.
-        ctrlB.Update(1, False)
+        ctrlB.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
         ctrlB.AddNew()
         ctrlB.Fields("ELCOD").Value = 20
         ctrlB.Fields("ELDES").Value = "VENDITA"
-        ctrlB.Update(1, False)
+        ctrlB.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
         ctrlB.AddNew()
         ctrlB.Fields("ELCOD").Value = 21
         ctrlB.Fields("ELDES").Value = "CORRISPETTIVI"
-        ctrlB.Update(1, False)
+        ctrlB.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
         ctrlB.AddNew()
         ctrlB.Fields("ELCOD").Value = 30
         ctrlB.Fields("ELDES").Value = "ORDINE A FORNITORE"
-        ctrlB.Update(1, False)
+        ctrlB.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
 
         ctrlB.AddNew()
         ctrlB.Fields("ELCOD").Value = 31
         ctrlB.Fields("ELDES").Value = "RESO A FORNITORE"
-        ctrlB.Update(1, False)
+        ctrlB.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
         ctrlB.AddNew()
         ctrlB.Fields("ELCOD").Value = 40
         ctrlB.Fields("ELDES").Value = "ORDINE DA CLIENTE"
-        ctrlB.Update(1, False)
+        ctrlB.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
         ctrlB.AddNew()
         ctrlB.Fields("ELCOD").Value = 41
         ctrlB.Fields("ELDES").Value = "RESO DA CLIENTE"
-        ctrlB.Update(1, False)
+        ctrlB.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
         ctrlB.AddNew()
         ctrlB.Fields("ELCOD").Value = 50
         ' "TRASFERIMENTO MAGAZ." is exactly 20 characters, the full width of ELDES. A longer
         ' description would not fit the field.
         ctrlB.Fields("ELDES").Value = "TRASFERIMENTO MAGAZ."
-        ctrlB.Update(1, False)
+        ctrlB.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
         ctrlB.Close()
         xDB1.Close()
@@ -1234,24 +1234,24 @@ Public Module Module2
         ' a warehouse transfer, while in ELECAU 30 is an order to a supplier.
         ctrlB.Fields("TBCODMOV").Value = 10
         ctrlB.Fields("TBDESMOV").Value = "ACQUISTO"
-        ctrlB.Update(1, False)
+        ctrlB.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
         ctrlB.AddNew()
         ctrlB.Fields("TBCODMOV").Value = 20
         ctrlB.Fields("TBDESMOV").Value = "VENDITA"
-        ctrlB.Update(1, False)
+        ctrlB.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
         ctrlB.AddNew()
         ctrlB.Fields("TBCODMOV").Value = 30
         ' "TRAS. MAGAZZINO" and "ORDINE A FORNI." are both exactly 15 characters, the full width
         ' of TBDESMOV.
         ctrlB.Fields("TBDESMOV").Value = "TRAS. MAGAZZINO"
-        ctrlB.Update(1, False)
+        ctrlB.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
         ctrlB.AddNew()
         ctrlB.Fields("TBCODMOV").Value = 40
         ctrlB.Fields("TBDESMOV").Value = "ORDINE A FORNI."
-        ctrlB.Update(1, False)
+        ctrlB.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
         ' The recordset and then the database are closed here, and each seeded row was written
         ' by its own Update call.

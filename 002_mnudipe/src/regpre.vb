@@ -174,7 +174,7 @@ Partial Public Class regpre
             If Trim(editCOMMESSA.Text) <> "" Then
                 rs1.Fields("PL_LUOGO").Value = editCOMMESSA.Text
             End If
-            rs1.Update(1, False)
+            rs1.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
         Else
 
@@ -223,7 +223,7 @@ Partial Public Class regpre
                 ' A failed Update is reported as a registration already made, and the inputs are
                 ' reset.
                 Try
-                    rs1.Update(1, False)
+                    rs1.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
                 Catch ex As Exception
                     editCODE.Text = ""
                     lbl_azi.Text = ""
@@ -252,7 +252,7 @@ Partial Public Class regpre
                 rs1.Fields("PL_ID2").Value = "0"
 
                 Try
-                    rs1.Update(1, False)
+                    rs1.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
                 Catch ex As Exception
                     editCODE.Text = ""
                     lbl_azi.Text = ""
@@ -352,7 +352,7 @@ Partial Public Class regpre
                 rs1.Fields("PL_LUOGO").Value = editCOMMESSA.Text
             End If
             editCODE.Text = ""
-            rs1.Update(1, False)
+            rs1.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
         Else
 
@@ -394,7 +394,7 @@ Partial Public Class regpre
                 rs1.Fields("PL_ID2").Value = Trim(Str(DateDiff(DateInterval.Minute, userD21, userD22)))
 
                 Try
-                    rs1.Update(1, False)
+                    rs1.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
                 Catch ex As Exception
                     editCODE.Text = ""
                     lbl_azi.Text = ""
@@ -421,7 +421,7 @@ Partial Public Class regpre
                 rs1.Fields("PL_ID2").Value = "0"
 
                 Try
-                    rs1.Update(1, False)
+                    rs1.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
                 Catch ex As Exception
                     editCODE.Text = ""
                     lbl_azi.Text = ""
@@ -516,11 +516,11 @@ Partial Public Class regpre
                 rs1.AddNew()
                 rs1.Fields("DI_COD").Value = idip
                 rs1.Fields("DI_NOME").Value = nome
-                rs1.Update(1, False)
+                rs1.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
             Else
                 rs1.Edit()
                 rs1.Fields("DI_NOME").Value = nome
-                rs1.Update(1, False)
+                rs1.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
             End If
         Loop While EOF(1) = False
         Catch ex As Exception

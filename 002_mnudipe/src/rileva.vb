@@ -30,7 +30,7 @@ Public Class rileva
         Dim codice As String
         ' Enter registers the typed code right away, then resets the name, company and time fields
         ' for the next employee.
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Call leggi_dip()
             MsgBox("Registrazione effettuata")
             lbl_azi.Text = ""
@@ -669,8 +669,8 @@ Public Class rileva
     End Sub
 
     Private Sub editCOMMESSA_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles editCOMMESSA.KeyDown
-        ' Key code 114 is F3, the same search key used in editCODE.
-        If e.KeyCode = 114 Then
+        ' F3 is the same search key used in editCODE.
+        If e.KeyCode = Keys.F3 Then
             Dim Diar_help As New Utility.Dia_cantieri
             Diar_help = New Utility.Dia_cantieri
             Diar_help.P_codcli = 0

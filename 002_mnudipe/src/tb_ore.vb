@@ -31,7 +31,7 @@ Public Class tb_ore
             rs_tb_ore.Fields("TB_ORDNOTEND").Value = "00:00"
             rs_tb_ore.Fields("TB_STRANOTINI").Value = "00:00"
             rs_tb_ore.Fields("TB_STRANOTEND").Value = "00:00"
-            rs_tb_ore.Update(1, False)
+            rs_tb_ore.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
             ordini.Text = "00:00"
             ordend.Text = "00:00"
@@ -85,7 +85,7 @@ Public Class tb_ore
             rs_tb_ore.Fields("TB_ORDNOTEND").Value = ordnotend.Text
             rs_tb_ore.Fields("TB_STRANOTINI").Value = stranotini.Text
             rs_tb_ore.Fields("TB_STRANOTEND").Value = stranotend.Text
-            rs_tb_ore.Update(1, False)
+            rs_tb_ore.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
 
         Else
@@ -102,7 +102,7 @@ Public Class tb_ore
             rs_tb_ore.Fields("TB_ORDNOTEND").Value = ordnotend.Text
             rs_tb_ore.Fields("TB_STRANOTINI").Value = stranotini.Text
             rs_tb_ore.Fields("TB_STRANOTEND").Value = stranotend.Text
-            rs_tb_ore.Update(1, False)
+            rs_tb_ore.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
 
         End If

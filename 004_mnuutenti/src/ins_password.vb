@@ -45,7 +45,7 @@ Public Class ins_password
         rs.Fields("LOG_DATA").Value = FormatDateTime(Date.Today, DateFormat.ShortDate)
         rs.Fields("LOG_ORA").Value = FormatDateTime(TimeOfDay, DateFormat.ShortTime)
         rs.Fields("LOG_DES").Value = Mid(descri, 1, 50)
-        rs.Update(1, False)
+        rs.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
         rs.Close()
 
         ws.Close()
