@@ -456,7 +456,6 @@ Public Class dispdetdipe
         ' The change is stored only when Salva is pressed.
         If e.KeyCode = Keys.F3 Then
             Dim ricerca As New Dia_cantieri
-            ricerca = New Dia_cantieri
             ricerca.P_codcli = 0
             ricerca.AZI_Codice = G_azi
             ricerca.AZI_User = AZI_user

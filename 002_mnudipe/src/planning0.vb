@@ -353,7 +353,6 @@ Public Class planning0
         totcol = grd_plan.Columns.Count
 
         s = New dispdetdipe
-        s = New dispdetdipe
 
         s.P_d1 = dt_start.Text
         s.P_d2 = dt_end.Text

@@ -657,7 +657,6 @@ Partial Public Class regpre
             ' P_codcli = 0 is passed in. After the dialog closes, its P_codcli and P_ragsoc fill
             ' the work-site id and name.
             Dim dlg_cantieri As New Utility.Dia_cantieri
-            dlg_cantieri = New Utility.Dia_cantieri
             dlg_cantieri.P_codcli = 0
             dlg_cantieri.AZI_Codice = G_azi
             dlg_cantieri.AZI_User = Me.AZI_user

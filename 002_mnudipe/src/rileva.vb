@@ -672,7 +672,6 @@ Public Class rileva
         ' F3 is the same search key used in editCODE.
         If e.KeyCode = Keys.F3 Then
             Dim Diar_help As New Utility.Dia_cantieri
-            Diar_help = New Utility.Dia_cantieri
             Diar_help.P_codcli = 0
             Diar_help.AZI_Codice = G_azi
             Diar_help.AZI_User = AZI_user

@@ -133,7 +133,6 @@ Friend Class DIPE
 
 
         Dim ogg_db As New mod_db
-        ogg_db = New mod_db
         ogg_db.Azi_cod = G_azi
         ogg_db.Azi_dir = G_dir
         ogg_db.Azi_percorso = Percorso

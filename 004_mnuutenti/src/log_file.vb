@@ -90,7 +90,6 @@ Public Class log_file
         sdb.Close()
 
         F = New st_documento
-        F = New st_documento
         F.P_titrep = "Stampa file log"
         F.P_nomerep = "st_log.rpt"
         ' ShowDialog blocks this form until the report window closes.
