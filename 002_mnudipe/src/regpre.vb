@@ -533,12 +533,12 @@ Partial Public Class regpre
 
     End Sub
     Private Sub btn_esporta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_esporta.Click
-        Dim mybolle As String
+        Dim cartella As String
         Folder.Description = "Salva in"
         If Folder.ShowDialog() <> DialogResult.OK Then
             Exit Sub
         End If
-        mybolle = Folder.SelectedPath
+        cartella = Folder.SelectedPath
 
         Dim di As IO.DirectoryInfo
 
@@ -575,7 +575,7 @@ Partial Public Class regpre
 
                             ' File number 1 is shared with the import, so only one of these files
                             ' may be open at a time.
-                            FileOpen(1, IO.Path.Combine(mybolle, di.Name + ".txt"), OpenMode.Output)
+                            FileOpen(1, IO.Path.Combine(cartella, di.Name + ".txt"), OpenMode.Output)
                             Do While Not (rs1.NoMatch Or rs1.EOF)
 
                                 ' Fixed-width columns: PL_ID 25, PL_ID1 7, PL_BOOK1 10, PL_STATO1

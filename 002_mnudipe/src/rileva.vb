@@ -263,7 +263,7 @@ Public Class rileva
     'Registra l'entrata oppure uscita
     '''''''''''''''''''''''''''''
     Private Sub leggi_dip()
-        Dim data_reg, minuti, keycom, plid1 As String
+        Dim data_reg, ora_reg, keycom, plid1 As String
         Dim gg_registro, mese_registro, anno_registro, ore_registro, minuti_registro As Integer
         Dim data_input, data_uscita As DateTime
         Dim db As DAO.Database
@@ -322,11 +322,11 @@ Public Class rileva
         ' any other layout gives a wrong key.
         data_reg = Mid(dt1.Text, 9, 2) & Mid(dt1.Text, 4, 2) & Mid(dt1.Text, 1, 2)
         keycom = Mid(edit_ORA.Text, 1, 2)
-        minuti = keycom
+        ora_reg = keycom
         keycom = Mid(edit_ORA.Text, 4, 2)
         ' edit_ORA "06:00" becomes "0600", which is appended to the date key and to the employee
         ' number.
-        minuti = minuti & keycom
+        ora_reg = ora_reg & keycom
 
 
         ' plid1 is 4 employee digits plus yymmdd, 10 characters; adding hhmm gives the
@@ -345,7 +345,7 @@ Public Class rileva
         ' waiting for its exit.
         If Rec1.NoMatch Or Rec1.EOF Then    'prima registrazione del giorno
             Rec1.AddNew()
-            Rec1.Fields("PL_ID").Value = plid1 & minuti
+            Rec1.Fields("PL_ID").Value = plid1 & ora_reg
             ' The six options share GroupBox1, so exactly one of these lines sets the
             ' single-letter hour type.
             If fl_CAS.Checked Then Rec1.Fields("PL_ID1").Value = "C"
@@ -354,7 +354,7 @@ Public Class rileva
             If fl_ORD.Checked Then Rec1.Fields("PL_ID1").Value = "O"
             If fl_PER.Checked Then Rec1.Fields("PL_ID1").Value = "P"
             If fl_SCI.Checked Then Rec1.Fields("PL_ID1").Value = "S"
-            Rec1.Fields("PL_BOOK1").Value = data_reg & minuti
+            Rec1.Fields("PL_BOOK1").Value = data_reg & ora_reg
             Rec1.Fields("PL_STATO1").Value = "E"
             Rec1.Fields("PL_BOOK2").Value = ""
             Rec1.Fields("PL_STATO2").Value = ""
@@ -371,7 +371,7 @@ Public Class rileva
             ' new entry below.
             If Trim(Rec1.Fields("PL_ID2").Value) = "0" Then   're-registra l'uscita
                 Rec1.Edit()
-                Rec1.Fields("PL_BOOK2").Value = data_reg & minuti
+                Rec1.Fields("PL_BOOK2").Value = data_reg & ora_reg
                 Rec1.Fields("PL_STATO2").Value = "U"
                 Rec1.Fields("PL_ID2").Value = "1"
                 keycom = Trim(Rec1.Fields("PL_BOOK1").Value)
@@ -384,7 +384,7 @@ Public Class rileva
                 ' the same way, so only their difference is used.
                 data_input = New DateTime(anno_registro, mese_registro, gg_registro, ore_registro, minuti_registro, 0)
 
-                keycom = Trim(data_reg & minuti)
+                keycom = Trim(data_reg & ora_reg)
                 anno_registro = Mid(keycom, 1, 2)
                 mese_registro = Mid(keycom, 3, 2)
                 gg_registro = Mid(keycom, 5, 2)
@@ -408,14 +408,14 @@ Public Class rileva
                 End Try
             Else
                 Rec1.AddNew()
-                Rec1.Fields("PL_ID").Value = plid1 & minuti
+                Rec1.Fields("PL_ID").Value = plid1 & ora_reg
                 If fl_CAS.Checked Then Rec1.Fields("PL_ID1").Value = "C"
                 If fl_FER.Checked Then Rec1.Fields("PL_ID1").Value = "F"
                 If fl_MAL.Checked Then Rec1.Fields("PL_ID1").Value = "M"
                 If fl_ORD.Checked Then Rec1.Fields("PL_ID1").Value = "O"
                 If fl_PER.Checked Then Rec1.Fields("PL_ID1").Value = "P"
                 If fl_SCI.Checked Then Rec1.Fields("PL_ID1").Value = "S"
-                Rec1.Fields("PL_BOOK1").Value = data_reg & minuti
+                Rec1.Fields("PL_BOOK1").Value = data_reg & ora_reg
                 Rec1.Fields("PL_STATO1").Value = "E"
                 Rec1.Fields("PL_BOOK2").Value = ""
                 Rec1.Fields("PL_STATO2").Value = ""
@@ -440,7 +440,7 @@ Public Class rileva
     End Sub
 
     Private Sub btn_importa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_importa.Click
-        Dim rec_input, codice, fileinput, aziende As String
+        Dim rec_input, nome, fileinput, aziende As String
         Dim dipen1 As Integer
         Dim db As DAO.Database
         Dim Rec1 As DAO.Recordset
@@ -496,7 +496,7 @@ Public Class rileva
                 MsgBox(">>> " & Err.Description)
                 Continue Do
             End Try
-            codice = Trim(Mid(rec_input, 9, 40))
+            nome = Trim(Mid(rec_input, 9, 40))
 
             ' Seek needs the PrimaryKey index set above. A match is renamed, and a missing
             ' employee is added.
@@ -504,11 +504,11 @@ Public Class rileva
             If Rec1.NoMatch Or Rec1.EOF Then
                 Rec1.AddNew()
                 Rec1.Fields("DI_COD").Value = dipen1
-                Rec1.Fields("DI_NOME").Value = codice
+                Rec1.Fields("DI_NOME").Value = nome
                 Rec1.Update()
             Else
                 Rec1.Edit()
-                Rec1.Fields("DI_NOME").Value = codice
+                Rec1.Fields("DI_NOME").Value = nome
                 Rec1.Update()
             End If
 
