@@ -49,6 +49,8 @@ Public Class UtentiTests
         am.ActiveControl = am.confpass
         am.confpass.Text = "m4"
         Assert.Equal("Errore", am.lbl_image.Text)
+        am.btn_SALVA.PerformClick()
+        Assert.Equal("admin:a1 luca:l1 mario:m2", Utenti(db))
         am.confpass.Text = "m3"
         Assert.Equal("Ok", am.lbl_image.Text)
         am.ActiveControl = g

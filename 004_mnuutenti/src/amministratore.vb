@@ -13,6 +13,11 @@ Public Class amministratore
     End Sub
 
     Private Sub btn_SALVA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_SALVA.Click
+        ' A password typed for the user shown is saved only when the confirmation matches it.
+        Dim riga As DataRowView = UTENTIBindingSource1.Current
+        Dim vecchia As String = ""
+        If riga IsNot Nothing AndAlso riga.Row.HasVersion(DataRowVersion.Original) Then vecchia = riga.Row("UT_PASSWORD", DataRowVersion.Original) & ""
+        If editUTPASSWORD.Text <> vecchia And editUTPASSWORD.Text <> confpass.Text Then Exit Sub
         grd_utenti.CommitEdit(DataGridViewDataErrorContexts.Commit)
         UTENTIBindingSource1.EndEdit()
         ' Rows without a name, which Mono's grid adds as soon as its new-row line is entered, are dropped.
