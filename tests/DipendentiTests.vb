@@ -99,6 +99,9 @@ Public Class DipendentiTests
         f.btn_load.PerformClick()
         Assert.Equal("1 di  2", f.lblNavLocation.Text)
         Assert.Equal({"15/01/2024 10"}, Righe(f.grd_tar))
+        ' Nuovo is refused while browsing, and the employee shown stays.
+        Assert.Equal({"Fase visualizzazione iniziata"}, Dialoghi(Sub() f.btn_nuovo.PerformClick()))
+        Assert.Equal({"1", "Rossi Mario", "1 di  2"}, {f.editCODICE.Text, f.editNOME.Text, f.lblNavLocation.Text})
         f.btnNavNext.PerformClick()
         Assert.Equal("2 di  2", f.lblNavLocation.Text)
         Assert.Equal("Bianchi Anna", f.editNOME.Text)
@@ -151,6 +154,8 @@ Public Class DipendentiTests
         f.btn_nuovo.PerformClick()
         Scrivi(f.editNOME, "Verdi Luca")
         Tariffa(f.grd_tar, New Date(2024, 5, 1), "14", aperta:=True)
+        f.btn_salva.PerformClick()
+        ' Salva again, with no employee in the boxes, changes nothing.
         f.btn_salva.PerformClick()
         Assert.Equal("1:Rossi Mario,3:Verdi Luca", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME) FROM (SELECT * FROM DIPENDENTI ORDER BY DI_COD)"))
         Assert.Equal("1:2024-01-15:10.0 3:2024-05-01:14.0", Tariffe(geadb))

@@ -306,6 +306,10 @@ Public Class dipendenti
             MsgBox("Fase inserimento nuovo cliente iniziata")
             Exit Sub
         End If
+        If G_visdip = True Then
+            MsgBox("Fase visualizzazione iniziata")
+            Exit Sub
+        End If
         G_nuodip = True
         Me.btnNavFirst.Enabled = False
         Me.btnNavNext.Enabled = False
@@ -432,7 +436,7 @@ Public Class dipendenti
             TariffeDS.Clear()
             ' Reloading the grid picks up values set by the database, such as TA_ID, for rows just
             ' inserted.
-            TARIFFETableAdapter.FillDIPE(TariffeDS.TARIFFE, CShort(editCODICE.Text))
+            TARIFFETableAdapter.FillDIPE(TariffeDS.TARIFFE, CShort(Val(editCODICE.Text)))
             grd_tar.AllowUserToAddRows = True
             Me.DIPENDENTIBindingSource.EndEdit()
             Me.DIPENDENTITableAdapter.Update(Me.DipeDS.DIPENDENTI)
