@@ -90,6 +90,10 @@ Public Class PresenzeTests
         r.edit_ORA.Text = "15:45"
         r.btn_registra.PerformClick()
         Assert.Equal("00072603160730|2603160730|E|495|2603161545|U", Valore(geadb, "SELECT PL_ID || '|' || PL_BOOK1 || '|' || PL_STATO1 || '|' || PL_ID2 || '|' || PL_BOOK2 || '|' || PL_STATO2 FROM PLAN"))
+        ' Enter on a code with no employee: no success shown, the label says why.
+        r.editCODE.Text = "00020009"
+        Assert.Empty(Dialoghi(Sub() Chiama(r, "editCODE_KeyDown", r.editCODE, New KeyEventArgs(Keys.Enter))))
+        Assert.Equal("Codice inesistente", r.lbl_nome.Text)
 
         ' The searches: employee (Dia_dipe) and work site (Dia_cantieri).
         Dialoghi(Sub() Chiama(r, "editCODE_KeyDown", r.editCODE, New KeyEventArgs(Keys.F3)),
@@ -111,6 +115,15 @@ Public Class PresenzeTests
         File.WriteAllLines(Path.Combine(cartella, "0002.txt"), {"00020007" & "Verdi Anna Maria".PadRight(40), "", "00020008" & "Neri Paolo".PadRight(40)})
         Dialoghi(Sub() Chiama(r, "btn_importa_Click", r.btn_importa, EventArgs.Empty), Sub(f) ScegliFile(r.Apri, Path.Combine(cartella, "0002.txt")))
         Assert.Equal("7:Verdi Anna Maria,8:Neri Paolo", Valore(geadb, "SELECT group_concat(DI_COD || ':' || DI_NOME) FROM (SELECT * FROM DIPENDENTI ORDER BY DI_COD)"))
+
+        ' Import and export with their dialog cancelled: no file is read, none is written (the
+        ' companies' folder is made as the export spells it: Windows names are case-blind).
+        File.WriteAllLines(Path.Combine(cartella, "0002.txt"), {"00020009" & "Bianchi Ugo"})
+        Assert.DoesNotContain(Dialoghi(Sub() Chiama(r, "btn_importa_Click", r.btn_importa, EventArgs.Empty)), Function(t) t.StartsWith(">>> "))
+        Assert.Equal(2L, Valore(geadb, "SELECT COUNT(*) FROM DIPENDENTI"))
+        Directory.CreateDirectory(Path.Combine("C:\BRINEBEX.NET\ARC\", "0002"))
+        Dialoghi(Sub() Chiama(r, "btn_esporta_Click", r.btn_esporta, EventArgs.Empty))
+        Assert.False(File.Exists("0002.txt"))
         Assert.Empty(Errori)
     End Sub
 End Class

@@ -17,6 +17,8 @@ Public Class rileva
     Public pioSendRequest As SCARD_IO_REQUEST
     Public pioRecvRequest As SCARD_IO_REQUEST
     Private G_lettore As String
+    ' Set by leggi_dip when it has written the entry or the exit.
+    Private registrato As Boolean
     ''''''''''''''''''''''''''''
     ''''Campi x passare dati
     Public AZI_Codice As String
@@ -28,10 +30,11 @@ Public Class rileva
 
     Private Sub editCODE_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles editCODE.KeyDown
         Dim codice As String
-        ' Enter registers the typed code right away, then resets the name, company and time fields
-        ' for the next employee.
+        ' Enter registers the typed code right away; once registered, the name, company and time
+        ' fields are reset for the next employee.
         If e.KeyCode = Keys.Enter Then
             Call leggi_dip()
+            If Not registrato Then Exit Sub
             MsgBox("Registrazione effettuata")
             lbl_azi.Text = ""
             lbl_nome.Text = ""
@@ -89,7 +92,7 @@ Public Class rileva
         SendBuff(6) = &H0
         SendBuff(7) = &H1
         SendBuff(8) = &H60
-        SendBuff(9) = "&H0"
+        SendBuff(9) = "&H1"
         SendLen = 10
         RecvLen = 2
         retCode = SendAPDU()
@@ -269,6 +272,7 @@ Public Class rileva
         Dim db As DAO.Database
         Dim Rec1 As DAO.Recordset
         Dim dipe_AZICODE As String
+        registrato = False
         keycom = Trim(editCODE.Text)
 
         ' "00000000" is the value the card routines leave after a failed read; no registration is
@@ -365,6 +369,7 @@ Public Class rileva
 
             editCODE.Text = ""
             Rec1.Update()
+            registrato = True
         Else
             Rec1.MoveLast()
             ' An open record (PL_ID2 "0") is closed as an exit. A closed one makes the next scan a
@@ -399,6 +404,7 @@ Public Class rileva
                     ' A failed Update is reported as an already made registration. A second scan
                     ' in the same minute builds the same PL_ID.
                     Rec1.Update()
+                    registrato = True
                 Catch ex As Exception
                     editCODE.Text = ""
                     lbl_azi.Text = ""
@@ -422,6 +428,7 @@ Public Class rileva
                 Rec1.Fields("PL_ID2").Value = "0"
                 Try
                     Rec1.Update()
+                    registrato = True
                 Catch ex As Exception
                     editCODE.Text = ""
                     lbl_azi.Text = ""
@@ -451,7 +458,7 @@ Public Class rileva
             MsgBox(Err.Description)
         End Try
 
-        Apri.ShowDialog()
+        If Apri.ShowDialog() <> DialogResult.OK Then Exit Sub
         fileinput = Apri.FileName
         ' The file name without ".txt" picks the company archive folder. "0001.txt" loads into
         ' c:\brinebex.net\arc\0001.
@@ -535,7 +542,7 @@ Public Class rileva
         Dim trovato As Boolean
 
         Folder.Description = "Salva in"
-        Call Folder.ShowDialog()
+        If Folder.ShowDialog() <> DialogResult.OK Then Exit Sub
         file_out = Folder.SelectedPath
 
         Dim di As System.IO.DirectoryInfo
